@@ -30,7 +30,9 @@ Public Class SimulatedUnit
 
     Public Function Commands() As String()
         If Not File.Exists(FilePath("commands.log")) Then Return New String() {}
-        Return File.ReadAllLines(FilePath("commands.log"))
+        Using reader As New StreamReader(New FileStream(FilePath("commands.log"), FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+            Return reader.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        End Using
     End Function
 
     Public Function Eeprom() As ClassEeprom
@@ -40,13 +42,12 @@ Public Class SimulatedUnit
     End Function
 
     ''' <summary>
-    ''' Waits up to the timeout for the condition, pumping the window messages of this thread.
+    ''' Waits up to the timeout for the condition.
     ''' </summary>
     Public Shared Function WaitUntil(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 20) As Boolean
         Dim limit As Date = Date.Now.AddSeconds(seconds)
         Do Until condition()
             If Date.Now > limit Then Return False
-            System.Windows.Forms.Application.DoEvents()
             Threading.Thread.Sleep(10)
         Loop
         Return True

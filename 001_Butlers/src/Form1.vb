@@ -277,6 +277,35 @@ Public Class Form1
         ControlloAggiornamenti()
     End Sub
 
+    ''' <summary>
+    ''' Reads the newest version number from the address in the settings and tells the user
+    ''' whether it is newer than this program.
+    ''' </summary>
+    Sub ControlloAggiornamenti()
+        MsgBox(EsitoAggiornamenti(), MsgBoxStyle.Information)
+    End Sub
+
+    Function EsitoAggiornamenti() As String
+        Try
+            Dim ultima As New Version(New Net.WebClient().DownloadString(My.Settings.UpdateUrl).Trim())
+            If ultima > My.Application.Info.Version Then Return "A new version is available: " & ultima.ToString()
+            Return "The program is up to date (version " & My.Application.Info.Version.ToString() & ")."
+        Catch ex As Exception
+            Return "Unable to check for updates: " & ex.Message
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Invokes code on a control from any thread, as in Bootloader.
+    ''' </summary>
+    Public Sub InvokeControl(Of T As Control)(Control As T, Action As [Action](Of T))
+        If Control.InvokeRequired Then
+            Control.Invoke(New Action(Of T, Action(Of T))(AddressOf InvokeControl), Control, Action)
+        Else
+            Action.Invoke(Control)
+        End If
+    End Sub
+
     Private Sub ToolStripMenuItemA_ABOUT_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemA_ABOUT.Click
         ' Ctrl+Shift on About creates a desktop shortcut that starts this program with -admin
         ' instead of showing the box.
@@ -470,7 +499,7 @@ Public Class Form1
 
 
         Select Case Butler.PID
-            Case ButlerLibrary.Butler.DeviceModels.SMSB12T
+            Case ButlerLibrary.Butler.DeviceModels.PID_SMSB12T
                 ' Reassigning the same resource manager reruns the setter so the panels adapt to
                 ' the model just attached.
                 setlanguages = CurrentLocalize
@@ -483,14 +512,14 @@ Public Class Form1
 
                 End If
 
-            Case ButlerLibrary.Butler.DeviceModels.SMSBM21TAB
+            Case ButlerLibrary.Butler.DeviceModels.PID_SMSBM21
                 setlanguages = CurrentLocalize
                 If PanelPrincipale.Visible = False Then
                     ImageButton8_Leggi_Click(sender, e)
 
                 End If
 
-            Case ButlerLibrary.Butler.DeviceModels.Bootloader
+            Case ButlerLibrary.Butler.DeviceModels.PID_Bootloader
 
                 ' A device in bootloader mode gets a modal bootloader dialog with the main form
                 ' hidden. The dialog is disposed even if ShowDialog throws.

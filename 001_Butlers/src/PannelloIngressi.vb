@@ -2,7 +2,7 @@ Public Class PannelloIngressi
 
     Private Modello As Integer
 
-    Public WriteOnly Property _Language(ByVal model As Integer) As System.Resources.ResourceManager
+    Default Public WriteOnly Property _Language(ByVal model As Integer) As System.Resources.ResourceManager
         Set(ByVal value As System.Resources.ResourceManager)
             ' A null manager changes neither the labels nor the visibility of the second input.
             If value IsNot Nothing Then

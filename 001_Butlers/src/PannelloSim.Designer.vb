@@ -31,16 +31,16 @@ Partial Class PannelloSim
         Me.LabelPin = New System.Windows.Forms.Label
         Me.TextBoxPin = New System.Windows.Forms.TextBox
         Me.CheckBoxPin = New System.Windows.Forms.CheckBox
-        Me.PanelAdvanced16 = New ButlerLibrary.AdvancedPanel
+        Me.PanelAdvanced16 = New Butlers.AdvancedPanel
         Me.Label1 = New System.Windows.Forms.Label
         Me.LabelTitle1 = New System.Windows.Forms.Label
-        Me.PanelAdvanced1 = New ButlerLibrary.AdvancedPanel
+        Me.PanelAdvanced1 = New Butlers.AdvancedPanel
         Me.RadioButton2 = New System.Windows.Forms.RadioButton
-        Me.PanelAdvanced2 = New ButlerLibrary.AdvancedPanel
+        Me.PanelAdvanced2 = New Butlers.AdvancedPanel
         Me.RadioButton1 = New System.Windows.Forms.RadioButton
         Me.LabelTitle2 = New System.Windows.Forms.Label
         Me.LabelMain = New System.Windows.Forms.Label
-        Me.PanelAdvanced15 = New ButlerLibrary.AdvancedPanel
+        Me.PanelAdvanced15 = New Butlers.AdvancedPanel
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.PanelAdvanced16.SuspendLayout()
         Me.PanelAdvanced1.SuspendLayout()
@@ -308,15 +308,15 @@ Partial Class PannelloSim
     Private WithEvents LabelPin As System.Windows.Forms.Label
     Private WithEvents TextBoxPin As System.Windows.Forms.TextBox
     Private WithEvents CheckBoxPin As System.Windows.Forms.CheckBox
-    Private WithEvents PanelAdvanced16 As ButlerLibrary.AdvancedPanel
+    Private WithEvents PanelAdvanced16 As Butlers.AdvancedPanel
     Private WithEvents LabelTitle1 As System.Windows.Forms.Label
-    Private WithEvents PanelAdvanced1 As ButlerLibrary.AdvancedPanel
+    Private WithEvents PanelAdvanced1 As Butlers.AdvancedPanel
     Private WithEvents LabelTitle2 As System.Windows.Forms.Label
-    Private WithEvents PanelAdvanced2 As ButlerLibrary.AdvancedPanel
+    Private WithEvents PanelAdvanced2 As Butlers.AdvancedPanel
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
     Friend WithEvents LabelMain As System.Windows.Forms.Label
-    Friend WithEvents PanelAdvanced15 As ButlerLibrary.AdvancedPanel
+    Friend WithEvents PanelAdvanced15 As Butlers.AdvancedPanel
 
 End Class

@@ -131,10 +131,21 @@ Namespace HidLibrary
                 If String.IsNullOrEmpty(Folder) Then Return ""
                 Dim path As String = IO.Path.Combine(Folder, "model")
                 If Not File.Exists(path) Then Return ""
-                Return File.ReadAllText(path).Trim().ToUpperInvariant()
+                Return String.Concat(ReadShared(path)).Trim().ToUpperInvariant()
             Catch ex As IOException
                 Return ""
             End Try
+        End Function
+
+        ' The files are shared with whoever feeds the unit, so none is locked while it is read.
+        Friend Shared Function ReadShared(ByVal path As String) As String()
+            Dim lines As New List(Of String)
+            Using reader As New StreamReader(New FileStream(path, FileMode.Open, FileAccess.Read, FileShare.ReadWrite Or FileShare.Delete))
+                Do While reader.Peek() >= 0
+                    lines.Add(reader.ReadLine())
+                Loop
+            End Using
+            Return lines.ToArray()
         End Function
 
         Friend Shared Function ProductIdOf(ByVal model As String) As Integer
@@ -279,7 +290,9 @@ Namespace HidLibrary
         End Sub
 
         Private Sub Log(ByVal line As String)
-            File.AppendAllText(UnitFile("commands.log"), line & Environment.NewLine)
+            Using writer As New StreamWriter(New FileStream(UnitFile("commands.log"), FileMode.Append, FileAccess.Write, FileShare.ReadWrite))
+                writer.WriteLine(line)
+            End Using
         End Sub
 
         Private Function ReadEeprom() As Byte()
@@ -294,7 +307,7 @@ Namespace HidLibrary
         ' Two reports marked 170,171 and 172,173 in bytes 63-64.
         Private Sub SendStatus()
             If Not File.Exists(UnitFile("status.txt")) Then Exit Sub
-            Dim lines As String() = File.ReadAllLines(UnitFile("status.txt"))
+            Dim lines As String() = ReadShared(UnitFile("status.txt"))
             For part As Integer = 0 To 1
                 Dim report(ReportLength - 1) As Byte
                 If part < lines.Length Then
@@ -313,7 +326,7 @@ Namespace HidLibrary
         Private Sub SendDebug()
             Dim path As String = UnitFile("debug.txt")
             If Not File.Exists(path) Then Exit Sub
-            Dim lines As String() = File.ReadAllLines(path)
+            Dim lines As String() = ReadShared(path)
             Dim sent As Integer
             debugLinesSent.TryGetValue(path, sent)
             For i As Integer = sent To lines.Length - 1

@@ -1,0 +1,112 @@
+' Stand-in for Microsoft.VisualBasic.PowerPacks.Printing.PrintForm, for running the program on Linux/Mono.
+' Only what Form1.vb (ToolStripMenuItem2_STAMPA_Click) uses: PrinterSettings, PrintAction and
+' Print(form, option), which prints (or previews) an image of the form scaled to the page.
+Imports System.ComponentModel
+Imports System.Drawing
+Imports System.Drawing.Printing
+Imports System.Windows.Forms
+
+' Global: the file is compiled into Butlers (root namespace Butlers); without it the class would
+' land in Butlers.Microsoft... and hide the real Microsoft.VisualBasic namespace there.
+Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
+
+    Public Class PrintForm
+        Inherits Component
+
+        ' What part of the form goes on the page.
+        Public Enum PrintOption
+            ClientAreaOnly = 1
+            CompatibleModeClientAreaOnly = 2
+            FullWindow = 3
+            CompatibleModeFullWindow = 4
+        End Enum
+
+        Private _printerSettings As New PrinterSettings()
+
+        Public Property PrinterSettings As PrinterSettings
+            Get
+                Return _printerSettings
+            End Get
+            Set(value As PrinterSettings)
+                _printerSettings = value
+            End Set
+        End Property
+
+        Public Property PrintAction As PrintAction = PrintAction.PrintToPrinter
+
+        Public Sub Print(form As Form, [option] As PrintOption)
+            If form Is Nothing Then Throw New ArgumentNullException(NameOf(form))
+            Dim image As Bitmap = TakeImage(form, [option])
+
+            Dim doc As New PrintDocument()
+            If _printerSettings IsNot Nothing Then
+                doc.PrinterSettings = _printerSettings
+                doc.DefaultPageSettings = CType(_printerSettings.DefaultPageSettings.Clone(), PageSettings)
+            End If
+            doc.DocumentName = form.Text
+            AddHandler doc.PrintPage,
+                Sub(sender As Object, e As PrintPageEventArgs)
+                    Dim area As Rectangle = e.MarginBounds
+                    Dim scale As Double = Math.Min(area.Width / CDbl(image.Width), area.Height / CDbl(image.Height))
+                    Dim w As Integer = CInt(image.Width * scale)
+                    Dim h As Integer = CInt(image.Height * scale)
+                    e.Graphics.DrawImage(image, New Rectangle(area.X, area.Y, w, h))
+                    e.HasMorePages = False
+                End Sub
+
+            If PrintAction = PrintAction.PrintToPreview Then
+                Using dlg As New PrintPreviewDialog()
+                    dlg.Document = doc
+                    dlg.ShowDialog(form)
+                End Using
+            Else
+                doc.Print()
+            End If
+            doc.Dispose()
+            image.Dispose()
+        End Sub
+
+        ' Image of the whole window, or of its client area only.
+        Private Shared Function TakeImage(form As Form, [option] As PrintOption) As Bitmap
+            Dim whole As Bitmap = Nothing
+            ' Mono's DrawToBitmap paints only the form itself, not its child controls:
+            ' there the window is copied from the screen instead.
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then whole = CopyWindowFromScreen(form)
+            If whole Is Nothing Then
+                whole = New Bitmap(Math.Max(1, form.Width), Math.Max(1, form.Height))
+                form.DrawToBitmap(whole, New Rectangle(0, 0, whole.Width, whole.Height))
+            End If
+            If [option] = PrintOption.FullWindow OrElse [option] = PrintOption.CompatibleModeFullWindow Then
+                Return whole
+            End If
+            ' client area: cut it out of the window image
+            Dim origin As Point = form.PointToScreen(Point.Empty)
+            Dim dx As Integer = origin.X - form.Left
+            Dim dy As Integer = origin.Y - form.Top
+            Dim client As Size = form.ClientSize
+            Dim src As Rectangle = Rectangle.Intersect(New Rectangle(dx, dy, client.Width, client.Height),
+                                                       New Rectangle(0, 0, whole.Width, whole.Height))
+            If src.Width <= 0 OrElse src.Height <= 0 Then Return whole
+            Dim part As Bitmap = whole.Clone(src, whole.PixelFormat)
+            whole.Dispose()
+            Return part
+        End Function
+
+        Private Shared Function CopyWindowFromScreen(form As Form) As Bitmap
+            If Not form.Visible OrElse form.WindowState = FormWindowState.Minimized Then Return Nothing
+            Try
+                form.Refresh()
+                Application.DoEvents()
+                Dim image As New Bitmap(Math.Max(1, form.Width), Math.Max(1, form.Height))
+                Using g As Graphics = Graphics.FromImage(image)
+                    g.CopyFromScreen(form.Location, Point.Empty, image.Size)
+                End Using
+                Return image
+            Catch ex As Exception
+                Return Nothing
+            End Try
+        End Function
+
+    End Class
+
+End Namespace
