@@ -26,7 +26,7 @@ Public Class FormTests
     ''' <summary>
     ''' Opens the window and waits for the automatic read that follows the unit's attach.
     ''' </summary>
-    Private Shared Function OpenWithUnit() As Form1
+    Friend Shared Function OpenWithUnit() As Form1
         Dim form = Open()
         Assert.True(UiThread.WaitUntil(Function() form.PanelPrincipale.Visible AndAlso form.ImageButton9_Scrivi.Enabled AndAlso form.ProgressBar1.Value = 0))
         Return form

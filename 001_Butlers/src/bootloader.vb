@@ -153,6 +153,8 @@ Public Class Bootloader
     ' uso possochiudere x decidere se con la chiusura della form si interrompe la connes.
     Private possochiudere As Boolean = True
     Private Sub Bootloader_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Application.Exit closes this form again; under Mono that would call it here once more.
+        If e IsNot Nothing AndAlso e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
         Application.Exit()
 
         Process.Start(Application.ExecutablePath)

@@ -8,7 +8,8 @@
 '   eeprom.bin    the unit's 32768-byte EEPROM (zeros when absent)
 '   status.txt    two lines of up to 62 hex bytes: report bytes 1-62 of the two status reports
 '   debug.txt     each new line is sent once as a debug report
-'   commands.log  the unit appends each command it receives
+'   commands.log  the unit appends each command it receives; after RESET_DEVICE it is gone
+'                 from the bus for a second, as a unit that restarts
 Namespace HidLibrary
 
     Public Enum HidReportType
@@ -126,9 +127,16 @@ Namespace HidLibrary
             End Get
         End Property
 
+        ' After RESET_DEVICE the unit (by folder) restarts: it is gone from the bus until this time.
+        Private Shared ReadOnly restartUntil As New Dictionary(Of String, Date)
+
         Friend Shared Function ReadModel() As String
             Try
                 If String.IsNullOrEmpty(Folder) Then Return ""
+                SyncLock restartUntil
+                    Dim restart As Date
+                    If restartUntil.TryGetValue(Folder, restart) AndAlso Date.Now < restart Then Return ""
+                End SyncLock
                 Dim path As String = IO.Path.Combine(Folder, "model")
                 If Not File.Exists(path) Then Return ""
                 Return String.Concat(ReadShared(path)).Trim().ToUpperInvariant()
@@ -281,7 +289,11 @@ Namespace HidLibrary
                     Log("BOOT_MODE")
                     File.WriteAllText(UnitFile("model.before"), word)
                     File.WriteAllText(UnitFile("model"), "BOOTLOADER")
-                Case 3 : Log("RESET_DEVICE")
+                Case 3
+                    Log("RESET_DEVICE")
+                    SyncLock restartUntil
+                        restartUntil(Folder) = Date.Now.AddSeconds(1)
+                    End SyncLock
                 Case 7 : Log("APPLY")
                 Case 8 : Log("TOGGLEOUT")
                 Case &HA : Log("FIRST_OK")
