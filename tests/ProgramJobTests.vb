@@ -10,8 +10,10 @@ Public Class ProgramJobTests
     Public Sub FactorySettingsWriteTheModelsFileToTheUnitThenReset()
         Dim junk As New ClassButlerSettings
         junk.Password = "9999"
+        junk.Inpu1SmsOpen = "no input 1 on this model"
         Using unit As New SimulatedUnit("SMSBM21", junk.Eeprom)
             Dim form = FormTests.OpenWithUnit()
+            Assert.Equal("", UiThread.Run(Function() form.PannelloIngressi1._INPUT1_TEXT_OPEN))
             UiThread.Run(Sub() GetType(Form1).GetMethod("ButtonFactory_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {form, EventArgs.Empty}))
             Assert.True(SimulatedUnit.WaitUntil(Function() unit.Commands().Contains("RESET_DEVICE")))
 

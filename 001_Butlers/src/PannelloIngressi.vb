@@ -4,6 +4,7 @@ Public Class PannelloIngressi
 
     Default Public WriteOnly Property _Language(ByVal model As Integer) As System.Resources.ResourceManager
         Set(ByVal value As System.Resources.ResourceManager)
+            Modello = model
             ' A null manager changes neither the labels nor the visibility of the second input.
             If value IsNot Nothing Then
                 ' The second input is shown only for model 0.
