@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports Butlers
 
 ''' <summary>
 ''' The program's jobs through Form1, created as the program creates it, on the simulated unit.

@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports Butlers
 
 ''' <summary>
 ''' The panels that hold lists, and the four string tables the program reads its texts from.

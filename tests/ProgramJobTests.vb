@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports Butlers
 
 ''' <summary>
 ''' The jobs that leave the main window: factory settings, firmware update, check for updates.

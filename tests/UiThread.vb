@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 
 ''' <summary>
 ''' One thread with a message loop, on which the tests create and drive the forms, as the

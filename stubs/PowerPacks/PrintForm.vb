@@ -1,10 +1,6 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks.Printing.PrintForm, for running the program on Linux/Mono.
 ' Only what Form1.vb (ToolStripMenuItem2_STAMPA_Click) uses: PrinterSettings, PrintAction and
 ' Print(form, option), which prints (or previews) an image of the form scaled to the page.
-Imports System.ComponentModel
-Imports System.Drawing
-Imports System.Drawing.Printing
-Imports System.Windows.Forms
 
 ' Global: the file is compiled into Butlers (root namespace Butlers); without it the class would
 ' land in Butlers.Microsoft... and hide the real Microsoft.VisualBasic namespace there.

@@ -4,8 +4,6 @@
 ' calls CreateObject, then every *.dll/*.exe in the application folder, for a public non-abstract class
 ' whose ProgId (or full name) matches, and creates it with its public parameterless constructor.
 ' The shortcut is written as a freedesktop-style text launcher instead of a Windows .lnk file.
-Imports System.IO
-Imports System.Runtime.InteropServices
 
 <ComVisible(True), ProgId("WScript.Shell")>
 Public Class WshShell

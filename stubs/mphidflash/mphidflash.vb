@@ -4,11 +4,6 @@
 '   model         the unit's model word (SMSB12T, SMSBM21 or BOOTLOADER); missing = unplugged
 '   model.before  while in BOOTLOADER, the model word the unit had before boot mode
 '   firmware.hex  written here by -w
-Imports System
-Imports System.Collections.Generic
-Imports System.Globalization
-Imports System.IO
-Imports System.Threading
 
 Module Program
 
