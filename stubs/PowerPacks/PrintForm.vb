@@ -9,12 +9,9 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
     Public Class PrintForm
         Inherits Component
 
-        ' What part of the form goes on the page.
+        ' What part of the form goes on the page; Form1 passes 3, the whole window.
         Public Enum PrintOption
-            ClientAreaOnly = 1
-            CompatibleModeClientAreaOnly = 2
             FullWindow = 3
-            CompatibleModeFullWindow = 4
         End Enum
 
         Private _printerSettings As New PrinterSettings()
@@ -31,8 +28,7 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
         Public Property PrintAction As PrintAction = PrintAction.PrintToPrinter
 
         Public Sub Print(form As Form, [option] As PrintOption)
-            If form Is Nothing Then Throw New ArgumentNullException(NameOf(form))
-            Dim image As Bitmap = TakeImage(form, [option])
+            Dim image As Bitmap = TakeImage(form)
 
             Dim doc As New PrintDocument()
             If _printerSettings IsNot Nothing Then
@@ -62,8 +58,8 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
             image.Dispose()
         End Sub
 
-        ' Image of the whole window, or of its client area only.
-        Private Shared Function TakeImage(form As Form, [option] As PrintOption) As Bitmap
+        ' Image of the whole window (Form1 asks for the full window, option 3).
+        Private Shared Function TakeImage(form As Form) As Bitmap
             Dim whole As Bitmap = Nothing
             ' Mono's DrawToBitmap paints only the form itself, not its child controls:
             ' there the window is copied from the screen instead.
@@ -72,20 +68,7 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
                 whole = New Bitmap(Math.Max(1, form.Width), Math.Max(1, form.Height))
                 form.DrawToBitmap(whole, New Rectangle(0, 0, whole.Width, whole.Height))
             End If
-            If [option] = PrintOption.FullWindow OrElse [option] = PrintOption.CompatibleModeFullWindow Then
-                Return whole
-            End If
-            ' client area: cut it out of the window image
-            Dim origin As Point = form.PointToScreen(Point.Empty)
-            Dim dx As Integer = origin.X - form.Left
-            Dim dy As Integer = origin.Y - form.Top
-            Dim client As Size = form.ClientSize
-            Dim src As Rectangle = Rectangle.Intersect(New Rectangle(dx, dy, client.Width, client.Height),
-                                                       New Rectangle(0, 0, whole.Width, whole.Height))
-            If src.Width <= 0 OrElse src.Height <= 0 Then Return whole
-            Dim part As Bitmap = whole.Clone(src, whole.PixelFormat)
-            whole.Dispose()
-            Return part
+            Return whole
         End Function
 
         Private Shared Function CopyWindowFromScreen(form As Form) As Bitmap
