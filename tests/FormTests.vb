@@ -92,8 +92,16 @@ Public Class FormTests
                              form.PannelloAmministratori.UtentiAmministratori = admins
                              form.PannelloTemperatura1._TMODE = 1
                              form.PannelloTemperatura1._SOGLIA_AUTOMATICO = 25
+                         End Sub)
+            ' Once the panels are read again (the blink), a selected sensor lets the alarms tab open.
+            Assert.True(UiThread.WaitUntil(Function() form.ImageButton9_Scrivi.BackColor = Drawing.Color.DarkOrange))
+            UiThread.Run(Sub()
+                             Assert.True(form.ImageButton4.Enabled)
+                             form.ImageButton4.Checked = True
+                             Assert.Same(form.TabPage4, form.TabControl1.SelectedTab)
                              form.PannelloSoglie1._AbilitaSoglia1 = True
                              form.PannelloSoglie1._SogliaSmsAlarm1 = 30
+                             form.PannelloSoglie1._SmsAlarmT1Max = "too hot"
                              Dim ring As New ClassButlerSettings.Users
                              ring.Add("+39333555", "relay")
                              form.PannelloRing1._SET_UTENTI_RING(ring)
@@ -117,6 +125,7 @@ Public Class FormTests
             Assert.Equal(25, written.AutomaticTreshold)
             Assert.True(written.TemperatureAlarm1Enabled)
             Assert.Equal(30, written.TemperatureAlarm1Threshold)
+            Assert.Equal("too hot", written.TemperatureAlarm1SmsHigh)
             Assert.Equal(3, written.ModeRelay)
             Assert.Equal("relay", written.RingUsers.Single().Nome)
             Assert.Equal("open", written.Inpu1SmsOpen)

@@ -11,6 +11,7 @@ Public Class LibraryRulesTests
         s.Password = "abcd"
         s.ModeRelay = 2
         s.TemperatureAlarm1Threshold = -5
+        s.TemperatureAlarm2Threshold = -50             ' -5.0 °C
         s.TemperatureAlarm2Enabled = True
         s.PincodeText = "0042"
         s.OperatorCode = "22210"
@@ -24,7 +25,9 @@ Public Class LibraryRulesTests
         Assert.Equal(System.Text.Encoding.ASCII.GetBytes("abcd"), page0.Take(4).ToArray())
         Assert.Equal(2, page0(5))
         Assert.Equal({&HFF, &HFB}, {page0(&H13), page0(&H14)})
-        Assert.Equal(65531, s.TemperatureAlarm1Threshold)
+        Assert.Equal(-5, s.TemperatureAlarm1Threshold)
+        Assert.Equal({&HFF, &HCE}, {page0(&H17), page0(&H18)})
+        Assert.Equal(-50, s.TemperatureAlarm2Threshold)
         Assert.Equal(1, page0(&H16))
         Assert.Equal("0042", s.PincodeText)
         Assert.Equal({Asc("2"), Asc("2"), Asc("2"), Asc("1"), Asc("0"), 0}, page0.Skip(&H20).Take(6).Select(Function(b) CInt(b)).ToArray())

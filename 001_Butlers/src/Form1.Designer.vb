@@ -238,6 +238,7 @@ Partial Class Form1
         Me.ToolStripMenuItem9_UPDATE.Name = "ToolStripMenuItem9_UPDATE"
         Me.ToolStripMenuItem9_UPDATE.Size = New System.Drawing.Size(171, 22)
         Me.ToolStripMenuItem9_UPDATE.Text = "Check for Updates"
+        Me.ToolStripMenuItem9_UPDATE.Visible = False
         '
         'ToolStripMenuItemA_ABOUT
         '

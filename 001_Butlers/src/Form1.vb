@@ -639,9 +639,9 @@ Public Class Form1
     End Sub
     ''' <summary>
     ''' This builds a new settings object from the panels. It also changes the UI: it clears the
-    ''' alarm enables when _TMODE is 0, copies modes between panels, and toggles ImageButton4. The
-    ''' timer calls it about every 600 ms, and ScriviButler calls it on a worker thread, so those UI
-    ''' side effects repeat.
+    ''' alarm enables when _TMODE is 0, copies modes between panels, and enables ImageButton4 only
+    ''' while a sensor is selected. The timer calls it about every 600 ms, and ScriviButler calls it
+    ''' on a worker thread, so those UI side effects repeat.
     ''' </summary>
     Private Function ImpostazioniScrittura() As ButlerLibrary.ClassButlerSettings
         Dim settings As New ButlerLibrary.ClassButlerSettings(Nothing)
@@ -665,8 +665,8 @@ Public Class Form1
             settings.ModeTemperature = ._TMODE
             ' Control writes in this function go through InvokeControl because it can run on the
             ' write worker thread. ImageButton4 opens the alarm thresholds tab and is enabled only
-            ' while _TMODE is 0.
-            InvokeControl(Of ImageButton)(ImageButton4, Sub(x) x.Enabled = (._TMODE = 0))
+            ' while _TMODE is not 0, as an alarm needs a sensor.
+            InvokeControl(Of ImageButton)(ImageButton4, Sub(x) x.Enabled = (._TMODE <> 0))
         End With
 
         With PannelloSoglie1

@@ -226,13 +226,13 @@ Public Class ClassButlerSettings
         End Set
     End Property
     ''' <summary>
-    ''' Big-endian word, with the high byte at 0x13 and the low byte at 0x14. Reads give 0 to 65535.
-    ''' Writes must fit a Short, so -5 is stored as FF FB and reads back as 65531.
+    ''' Big-endian word, with the high byte at 0x13 and the low byte at 0x14. Reads are signed.
+    ''' Writes must fit a Short, so -5 is stored as FF FB and reads back as -5.
     ''' </summary>
     Public Property TemperatureAlarm1Threshold() As Integer
         Get
             Dim oPage = Me.myEEPROM(0)
-            Return ByteConversion.BytesToWord(oPage.BYTE_13, oPage.BYTE_14)
+            Return (ByteConversion.BytesToWord(oPage.BYTE_13, oPage.BYTE_14) << 16) >> 16 ' signed word
         End Get
         Set(ByVal value As Integer)
             Dim oPage = Me.myEEPROM(0)
@@ -278,7 +278,7 @@ Public Class ClassButlerSettings
     Public Property TemperatureAlarm2Threshold() As Integer
         Get
             Dim oPage = Me.myEEPROM(0)
-            Return ByteConversion.BytesToWord(oPage.BYTE_17, oPage.BYTE_18)
+            Return (ByteConversion.BytesToWord(oPage.BYTE_17, oPage.BYTE_18) << 16) >> 16 ' signed word
         End Get
         Set(ByVal value As Integer)
             Dim oPage = Me.myEEPROM(0)
