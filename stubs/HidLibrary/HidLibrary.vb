@@ -110,6 +110,7 @@ Namespace HidLibrary
         Private ReadOnly outQueue As New Queue(Of Byte())
         Private inPipeThread As Thread
         Private monitorThread As Thread
+        Private openedOn As SynchronizationContext
         Private plugged As Boolean = True
         Private Shared ReadOnly debugLinesSent As New Dictionary(Of String, Integer)
 
@@ -214,6 +215,7 @@ Namespace HidLibrary
 
         Public Sub Open(ByVal readMode As DeviceMode, ByVal writeMode As DeviceMode)
             If monitorThread IsNot Nothing Then Exit Sub
+            openedOn = SynchronizationContext.Current
             monitorThread = New Thread(AddressOf Watch) With {.IsBackground = True, .Name = "HID monitor"}
             monitorThread.Start()
         End Sub
@@ -222,13 +224,18 @@ Namespace HidLibrary
             plugged = False
         End Sub
 
-        ' Raises Inserted at once, then Removed and Inserted as the model file leaves and returns.
+        ' Raises Inserted at once, then Removed and Inserted as the model file leaves and returns,
+        ' posted to the thread that opened the device when it has a message loop.
         Private Sub Watch()
             Dim present As Boolean = False
             Do
                 Dim now As Boolean = ReadModel() = word
-                If now AndAlso Not present Then RaiseEvent Inserted(Me, EventArgs.Empty)
-                If present AndAlso Not now Then RaiseEvent Removed(Me, EventArgs.Empty)
+                If now <> present Then
+                    Dim raise As SendOrPostCallback = Sub(state)
+                                                          If CBool(state) Then RaiseEvent Inserted(Me, EventArgs.Empty) Else RaiseEvent Removed(Me, EventArgs.Empty)
+                                                      End Sub
+                    If openedOn Is Nothing Then raise(now) Else openedOn.Post(raise, now)
+                End If
                 present = now
                 Thread.Sleep(200)
             Loop
