@@ -68,6 +68,7 @@ Public Class PannelloRing
             Return CInt(NumericPulseDelay.Value)
         End Get
         Set(value As Integer)
+            If TopLevelControl?.InvokeRequired Then TopLevelControl.Invoke(Sub() _PULSE_DELAY = value) : Return
             NumericPulseDelay.Value = Math.Max(NumericPulseDelay.Minimum, Math.Min(NumericPulseDelay.Maximum, value))
         End Set
     End Property
@@ -86,6 +87,7 @@ Public Class PannelloRing
             Return 0
         End Get
         Set(value As Integer)
+            If TopLevelControl?.InvokeRequired Then TopLevelControl.Invoke(Sub() _RMODE = value) : Return
             Select Case value
                 Case 1
                     RadioButton2.Checked = True
@@ -107,6 +109,7 @@ Public Class PannelloRing
             Return If(CheckBoxFeedback.Checked, 1, 0)
         End Get
         Set(value As Integer)
+            If TopLevelControl?.InvokeRequired Then TopLevelControl.Invoke(Sub() _SMS_FEEDBACK = value) : Return
             CheckBoxFeedback.Checked = (value = 1)
         End Set
     End Property
@@ -116,6 +119,7 @@ Public Class PannelloRing
             Return SmsTextboxPulse.Text
         End Get
         Set(value As String)
+            If TopLevelControl?.InvokeRequired Then TopLevelControl.Invoke(Sub() _SMS_PULSE_TEXT = value) : Return
             SmsTextboxPulse.Text = value
         End Set
     End Property
@@ -208,9 +212,12 @@ Public Class PannelloRing
         AggiornaConteggio()
     End Sub
 
+    ' Under Mono, a control whose window was never created (a tab not yet shown) neither needs
+    ' nor does an Invoke, so its form is asked and invoked instead.
     Private Sub InvokeControl(Of T As Control)(ByVal Control As T, ByVal Action As Action(Of T))
-        If Control.InvokeRequired Then
-            Control.Invoke(New Action(Of T, Action(Of T))(AddressOf InvokeControl), Control, Action)
+        Dim owner As Control = If(Control.TopLevelControl, Control)
+        If owner.InvokeRequired Then
+            owner.Invoke(New Action(Of T, Action(Of T))(AddressOf InvokeControl), Control, Action)
         Else
             Action.Invoke(Control)
         End If

@@ -89,9 +89,12 @@ Public Class PannelloStato
         Return If(value <> 0, "On", "Off")
     End Function
 
+    ' Under Mono, a control whose window was never created (a tab not yet shown) neither needs
+    ' nor does an Invoke, so its form is asked and invoked instead.
     Private Sub InvokeControl(Of T As Control)(ByVal Control As T, ByVal Action As Action(Of T))
-        If Control.InvokeRequired Then
-            Control.Invoke(New Action(Of T, Action(Of T))(AddressOf InvokeControl), Control, Action)
+        Dim owner As Control = If(Control.TopLevelControl, Control)
+        If owner.InvokeRequired Then
+            owner.Invoke(New Action(Of T, Action(Of T))(AddressOf InvokeControl), Control, Action)
         Else
             Action.Invoke(Control)
         End If
