@@ -38,7 +38,11 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
             doc.DocumentName = form.Text
             AddHandler doc.PrintPage,
                 Sub(sender As Object, e As PrintPageEventArgs)
-                    Dim area As Rectangle = e.MarginBounds
+                    ' Mono gives the margins of a landscape page but draws the page portrait, so the
+                    ' image goes where both fit.
+                    Dim m As Margins = e.PageSettings.Margins
+                    Dim page As New Rectangle(m.Left, m.Top, e.PageBounds.Width - m.Left - m.Right, e.PageBounds.Height - m.Top - m.Bottom)
+                    Dim area As Rectangle = Rectangle.Intersect(e.MarginBounds, page)
                     Dim scale As Double = Math.Min(area.Width / CDbl(image.Width), area.Height / CDbl(image.Height))
                     Dim w As Integer = CInt(image.Width * scale)
                     Dim h As Integer = CInt(image.Height * scale)
@@ -49,6 +53,7 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
             If PrintAction = PrintAction.PrintToPreview Then
                 Using dlg As New PrintPreviewDialog()
                     dlg.Document = doc
+                    dlg.Size = form.Size
                     dlg.ShowDialog(form)
                 End Using
             Else
@@ -76,9 +81,11 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
             Try
                 form.Refresh()
                 Application.DoEvents()
-                Dim image As New Bitmap(Math.Max(1, form.Width), Math.Max(1, form.Height))
+                ' The window as drawn on the screen: its client area, without Mono's guess of a frame.
+                Dim bounds As Rectangle = form.RectangleToScreen(form.ClientRectangle)
+                Dim image As New Bitmap(Math.Max(1, bounds.Width), Math.Max(1, bounds.Height))
                 Using g As Graphics = Graphics.FromImage(image)
-                    g.CopyFromScreen(form.Location, Point.Empty, image.Size)
+                    g.CopyFromScreen(bounds.Location, Point.Empty, image.Size)
                 End Using
                 Return image
             Catch ex As Exception
