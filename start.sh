@@ -7,6 +7,7 @@ root=$(cd "$(dirname "$0")" && pwd)
 bin="$root/001_Butlers/src/bin/Debug/net48"
 [ -f "$bin/Butlers.exe" ] || dotnet build "$root/001_Butlers/src/Butlers.vbproj"
 export MONO_IOMAP=all
+export BUTLERS_START_SCRIPT="$root/start.sh"   # for the "Butlers Admin" desktop launcher
 export BUTLER_DEVICE_DIR=${BUTLER_DEVICE_DIR:-$HOME/butler-unit}
 mkdir -p "$BUTLER_DEVICE_DIR"
 cd "$bin"

@@ -63,7 +63,10 @@ Public Class WshShortcut
             Directory.CreateDirectory(folder)
         End If
 
-        Dim exec As String = "mono """ & TargetPath & """"
+        ' The launcher starts the program as start.sh does, through the script itself when the
+        ' program was started by it (start.sh names itself in BUTLERS_START_SCRIPT).
+        Dim script As String = Environment.GetEnvironmentVariable("BUTLERS_START_SCRIPT")
+        Dim exec As String = If(String.IsNullOrEmpty(script), "env MONO_IOMAP=all mono """ & TargetPath & """", """" & script & """")
         If Not String.IsNullOrEmpty(Arguments) Then exec &= " " & Arguments
 
         Dim text As New System.Text.StringBuilder()
