@@ -12,16 +12,23 @@ Public NotInheritable Class UiThread
             If marshal Is Nothing Then
                 Dim ready As New Threading.ManualResetEvent(False)
                 Dim created As Control = Nothing
+                Dim failure As Exception = Nothing
                 Dim loopThread As New Threading.Thread(Sub()
-                                                           created = New Control()
-                                                           Dim handle = created.Handle
-                                                           ready.Set()
-                                                           Application.Run()
+                                                           Try
+                                                               created = New Control()
+                                                               Dim handle = created.Handle
+                                                           Catch ex As Exception
+                                                               failure = ex
+                                                           Finally
+                                                               ready.Set()
+                                                           End Try
+                                                           If failure Is Nothing Then Application.Run()
                                                        End Sub)
                 loopThread.IsBackground = True
                 loopThread.SetApartmentState(Threading.ApartmentState.STA)
                 loopThread.Start()
                 ready.WaitOne()
+                If failure IsNot Nothing Then Throw New InvalidOperationException("The UI thread could not start.", failure)
                 marshal = created
             End If
             Return marshal
