@@ -141,6 +141,26 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Public Sub OtherSettingsShowTheOperatorReadAndLeaveTheDirtyCheckEqual()
+        Dim manual As New ClassButlerSettings
+        manual.OperatorMode = 1
+        manual.OperatorCode = "22210"                  ' not the first Italy row in name order
+        Dim factory As New ClassEeprom
+        Assert.True(factory.LoadFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "factorydefault0.eep")))
+        For Each eeprom In {manual.Eeprom, factory}
+            Using unit As New SimulatedUnit("SMSB12T", eeprom)
+                Dim form = OpenWithUnit()
+                UiThread.Run(Sub() form.ImageButton7.Checked = True)
+                Dim curr As ClassButlerSettings = UiThread.Run(Function() GetType(Form1).GetField("curr", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form))
+                Dim panels As ClassButlerSettings = Call_(form, "ImpostazioniScrittura")
+                Assert.Equal(curr.Eeprom.EepromToArray, panels.Eeprom.EepromToArray)
+                If eeprom Is manual.Eeprom Then Assert.Equal("22210", panels.OperatorCode)
+                Close(form)
+            End Using
+        Next
+    End Sub
+
+    <Fact>
     Public Sub PanelsSetFromTheReadWorkerChangeOnTheWindowsThread()
         Using unit As New SimulatedUnit()
             Dim form = Open()
@@ -167,12 +187,17 @@ Public Class FormTests
         settings.ModeTemperature = 1
         Using unit As New SimulatedUnit("SMSB12T", settings.Eeprom)
             Dim form = OpenWithUnit()
+            Dim windowThread = UiThread.Run(Function() Threading.Thread.CurrentThread)
+            Dim labelChangedOn As Threading.Thread = Nothing
+            UiThread.Run(Sub() AddHandler form.Label1.TextChanged, Sub() labelChangedOn = Threading.Thread.CurrentThread)
             Dim line1(61) As Byte
             line1(0) = Asc("+") : line1(1) = 21 : line1(2) = 5  ' internal probe 21.5
             line1(6) = 17 : line1(7) = 1
             System.Text.Encoding.ASCII.GetBytes("356938035643809").CopyTo(line1, 27)
             line1(60) = 2                                      ' LED code 2
-            File.WriteAllLines(unit.FilePath("status.txt"), {BitConverter.ToString(line1).Replace("-", ""), ""})
+            Dim line2(61) As Byte
+            System.Text.Encoding.ASCII.GetBytes("24/05/17").CopyTo(line2, 2)   ' purchase date
+            File.WriteAllLines(unit.FilePath("status.txt"), {BitConverter.ToString(line1).Replace("-", ""), BitConverter.ToString(line2).Replace("-", "")})
             File.WriteAllText(unit.FilePath("debug.txt"), "+CREG: 1" & vbLf)
 
             Assert.True(UiThread.WaitUntil(Function() form.PannelloStato1.LabelImeiValue.Text = "356938035643809"))
@@ -180,9 +205,12 @@ Public Class FormTests
             Assert.True(UiThread.WaitUntil(Function() form.PannelloStato1.ListBoxDebug.Items.Contains("**+CREG: 1")))
             Dim error2 = GetType(Form1).GetField("error2", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
             Assert.True(UiThread.WaitUntil(Function() form.Label1.Text = error2 AndAlso form.PictureBox1.Visible))
+            ' The report comes in on the USB input thread; Butler hands it to Form1 on the window's thread.
+            Assert.Same(windowThread, labelChangedOn)
             UiThread.Run(Sub()
                              Assert.Equal("17", form.PannelloStato1.LabelSignalValue.Text)
                              Assert.Equal("SMSB12T", form.PannelloStato1.LabelModelValue.Text)
+                             Assert.Equal("24/05/17", form.PannelloStato1.LabelPurchaseDateValue.Text)
                          End Sub)
             Close(form)
         End Using

@@ -12,16 +12,8 @@ Public Class ProgramJobTests
         Using unit As New SimulatedUnit("SMSBM21", junk.Eeprom)
             Dim form = FormTests.OpenWithUnit()
             Assert.Equal("", UiThread.Run(Function() form.PannelloIngressi1._INPUT1_TEXT_OPEN))
-            ' Under Mono the factory write now and then stops half-way on an exception in the library's
-            ' write loop, where Form1 steps its progress bar from the worker (README, known limits),
-            ' so the job gets a second try.
-            Dim done = False
-            For attempt = 1 To 2
-                UiThread.Run(Sub() GetType(Form1).GetMethod("ButtonFactory_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {form, EventArgs.Empty}))
-                done = SimulatedUnit.WaitUntil(Function() unit.Commands().Contains("RESET_DEVICE"))
-                If done Then Exit For
-            Next
-            Assert.True(done)
+            UiThread.Run(Sub() GetType(Form1).GetMethod("ButtonFactory_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {form, EventArgs.Empty}))
+            Assert.True(SimulatedUnit.WaitUntil(Function() unit.Commands().Contains("RESET_DEVICE")))
 
             Dim factory As New ClassEeprom
             Assert.True(factory.LoadFile(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "factorydefault1.eep")))

@@ -107,6 +107,9 @@ Public Class PannelloSim
                     RadioButton1.Checked = True
                     _modo_operatore = 0
             End Select
+            ' The radio buttons raise no event when the mode is already shown, so the rule of the
+            ' mode (in automatic, no operator row is selected) is applied here, as Load applies it.
+            ControlloManAuto()
         End Set
     End Property
 
@@ -144,6 +147,10 @@ Public Class PannelloSim
 
             DataGridView1.SuspendLayout()
 
+            ' Under Mono the grid makes its first visible row the current one when its window is
+            ' created, which would replace the row chosen here, so the window is created first.
+            Dim gridWindow As IntPtr = DataGridView1.Handle
+
             For Each _row As DataGridViewRow In DataGridView1.Rows
                 ' Cell text from the file and the argument both go through numeric conversion, so
                 ' "0222" matches "222".
@@ -153,6 +160,10 @@ Public Class PannelloSim
                     _row.Visible = True
 
                     DataGridView1.FirstDisplayedScrollingRowIndex = _row.Index
+
+                    ' The row also becomes the current one, so hiding the other countries' rows
+                    ' below does not move the current row, and with it the selection, elsewhere.
+                    DataGridView1.CurrentCell = _row.Cells(0)
 
                     'La seleziono
                     _row.Selected = True

@@ -9,8 +9,8 @@ Public Class PannelloStato
     ''' or a device that is gone (Butler.HwVersion then throws), does not stop the USB thread; the
     ''' values shown before the failing one are kept.
     ''' </summary>
-    ''' <param name="settings">Settings last read from the unit, for the purchase date; may be
-    ''' Nothing before the first read.</param>
+    ''' <param name="settings">Form1's settings built from the panels; they never hold the purchase
+    ''' date (page 8), which is taken from the report.</param>
     Public Sub Scrivi_Stato(ByVal Butler As ButlerLibrary.Butler, ByVal status As ButlerLibrary.ClassButlerStatus, ByVal settings As ButlerLibrary.ClassButlerSettings)
         Try
             SetValue(LabelModelValue, Butler.DeviceModel)
@@ -41,11 +41,7 @@ Public Class PannelloStato
             SetValue(LabelOutputValue, OnOff(status.Outputstatus))
             SetValue(LabelButtonValue, If(status.ButtonPressed, "Pressed", "Released"))
             SetValue(LabelSmsCounterValue, status.SMS_COUNTER.ToString())
-            If settings IsNot Nothing Then
-                SetValue(LabelPurchaseDateValue, settings.PurchaseDate)
-            Else
-                SetValue(LabelPurchaseDateValue, "")
-            End If
+            SetValue(LabelPurchaseDateValue, status.PURCHASE_DATE)
             SetValue(LabelSmsCenterValue, status.SMS_CENTER)
         Catch ex As Exception
 

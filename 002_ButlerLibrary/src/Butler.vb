@@ -94,20 +94,20 @@ Public Class Butler
 
                     AttachedState = True
                     _DeviceModel = IHidDevice.ProductName
-                    RaiseEvent Attached(Me, New System.EventArgs())
+                    Raise(AttachedEvent, New Object() {Me, New System.EventArgs()})
                 End If
 
             Else ' se nessun dispositivo è connesso
                 If AttachedState Then ' se era collegato prima
                     ' flag attached = FALSE
                     AttachedState = False
-                    RaiseEvent Detached(Me, New System.EventArgs())
+                    Raise(DetachedEvent, New Object() {Me, New System.EventArgs()})
                 End If
             End If
         Catch ex As Exception ' se si verifica qualche errore
             IHidDevice = Nothing
             AttachedState = False
-            RaiseEvent Detached(Me, New System.EventArgs())
+            Raise(DetachedEvent, New Object() {Me, New System.EventArgs()})
         End Try
     End Sub
 
@@ -198,7 +198,7 @@ Public Class Butler
         ' yet.
         If e(63) = 172 And e(64) = 173 Then
             Status2temp = ReportToBytes(e)
-            RaiseEvent StuatusChanged(Me, New ClassButlerStatus(Status1temp, Status2temp))
+            Raise(StuatusChangedEvent, New Object() {Me, New ClassButlerStatus(Status1temp, Status2temp)})
         End If
         If e(1) = 42 And e(2) = 42 Then
             Dim textmessage As String
@@ -207,7 +207,7 @@ Public Class Butler
             textmessage = System.Text.Encoding.ASCII.GetString(ReportToBytes64(e)).Trim(Chr(0))
             textmessage = textmessage.Replace(Chr(10), "")
             textmessage = textmessage.Replace(Chr(13), " ")
-            RaiseEvent DebugReceived(Me, New DebugReceivedEventArgs(textmessage))
+            Raise(DebugReceivedEvent, New Object() {Me, New DebugReceivedEventArgs(textmessage)})
         End If
 
     End Sub
@@ -246,7 +246,7 @@ Public Class Butler
 
             For Each page As Integer In pages
 
-                RaiseEvent ProgressChanged(Me, New System.EventArgs())
+                Raise(ProgressChangedEvent, New Object() {Me, New System.EventArgs()})
 
                 ' The page becomes a byte address in four hex digits, which is split into high and
                 ' low byte (page 10 gives "0280", so 02 and 80). Pages must stay below 1024 for
@@ -315,7 +315,7 @@ Public Class Butler
                 Dim r As HidLibrary.HidReport = IHidDevice.GetEmptyReport(HidLibrary.HidReportType.Output)
                 r.Bytes = bReport
 
-                RaiseEvent ProgressChanged(Me, New System.EventArgs())
+                Raise(ProgressChangedEvent, New Object() {Me, New System.EventArgs()})
                 IHidDevice.WriteOutPipeReport(r)
                 Dim firsttime As Date = Now
                 Do While PageReadedAddress <> page
@@ -497,7 +497,7 @@ Public Class Butler
 
                 ' The event and the ByRef argument each receive their own ClassButlerSettings
                 ' built from the same EEPROM.
-                RaiseEvent SettingsLoaded(Me, New ClassButlerSettings(EEPROM))
+                Raise(SettingsLoadedEvent, New Object() {Me, New ClassButlerSettings(EEPROM)})
                 settings = New ClassButlerSettings(EEPROM)
                 Return True
             End If
@@ -510,7 +510,7 @@ Public Class Butler
             ' APPLY is sent only after every page has been acknowledged.
             If WriteEEprom(WriteEepromPages(settings), settings.Eeprom) Then
                 SendCommand(ButlerCommand.APPLY)
-                RaiseEvent SettingsSaved(Me, New System.EventArgs())
+                Raise(SettingsSavedEvent, New Object() {Me, New System.EventArgs()})
                 Return True
             End If
         Next
@@ -550,7 +550,7 @@ Public Class Butler
                     If WriteEEprom(ReadWriteFullPage, ToWrite) Then
                         ' faccio il reset 
                         SendCommand(ButlerCommand.APPLY)
-                        RaiseEvent SettingsSaved(Me, New System.EventArgs())
+                        Raise(SettingsSavedEvent, New Object() {Me, New System.EventArgs()})
                         Return True
                     End If
                 End If
@@ -562,7 +562,7 @@ Public Class Butler
                     If WriteEEprom(ReadWriteFullPage, ToWrite) Then
                         ' faccio il reset 
                         SendCommand(ButlerCommand.APPLY)
-                        RaiseEvent SettingsSaved(Me, New System.EventArgs())
+                        Raise(SettingsSavedEvent, New Object() {Me, New System.EventArgs()})
                         Return True
                     End If
                 End If
