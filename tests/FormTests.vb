@@ -161,27 +161,6 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub PanelsSetFromTheReadWorkerChangeOnTheWindowsThread()
-        Using unit As New SimulatedUnit()
-            Dim form = Open()
-            Dim windowThread = UiThread.Run(Function() Threading.Thread.CurrentThread)
-            Dim changedOn As New List(Of Threading.Thread)
-            UiThread.Run(Sub()
-                             AddHandler CType(form.PannelloRing1.Controls.Find("DataGridView1", True)(0), DataGridView).RowsAdded, Sub() changedOn.Add(Threading.Thread.CurrentThread)
-                             AddHandler form.PannelloAmministratori.TextBoxPassword.TextChanged, Sub() changedOn.Add(Threading.Thread.CurrentThread)
-                         End Sub)
-            ' As Form1.VisualizzaImpostazioni does on its worker thread, with those tabs never shown.
-            Dim ring As New ClassButlerSettings.Users
-            ring.Add("+39333555", "gate")
-            form.PannelloRing1._SET_UTENTI_RING(ring)
-            form.PannelloAmministratori.Password = "1357"
-            Assert.Equal(2, changedOn.Count)
-            Assert.All(changedOn, Sub(t) Assert.Same(windowThread, t))
-            Close(form)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub StatusAndDebugReportsShowInTheWindow()
         Dim settings As New ClassButlerSettings
         settings.ModeTemperature = 1

@@ -25,8 +25,8 @@ Public Class PannelloAmministratori
 
     ''' <summary>
     ''' Get: one entry per non-empty box, in box order, with an empty Nome. Set: fills the boxes in
-    ''' order with the first six numbers and clears the others. Form1 sets both properties from
-    ''' its read worker thread, so the setters run on the UI thread.
+    ''' order with the first six numbers and clears the others. Set from another thread, the
+    ''' setters run on the UI thread.
     ''' </summary>
     Public Property UtentiAmministratori As ButlerLibrary.ClassButlerSettings.Users
         Get

@@ -44,8 +44,8 @@ Public Class PannelloRing
     End Property
 
     ''' <summary>
-    ''' Replaces the grid contents with the list, at most 300 rows. Form1 calls it from the read
-    ''' worker thread, so the grid is filled on the UI thread.
+    ''' Replaces the grid contents with the list, at most 300 rows. Called from another thread, it
+    ''' fills the grid on the UI thread.
     ''' </summary>
     Public Sub _SET_UTENTI_RING(ByVal users As ButlerLibrary.ClassButlerSettings.Users)
         InvokeControl(DataGridView1, Sub(x)

@@ -1,13 +1,14 @@
 ''' <summary>
 ''' Status tab: the values of the last status report in a two-column table, plus the debug lines
-''' sent by the unit. Scrivi_Stato and AddLinedebug are called from the USB reader thread.
+''' sent by the unit. Form1 calls Scrivi_Stato and AddLinedebug from its handlers of Butler's
+''' events, which Butler raises on the window's thread.
 ''' </summary>
 Public Class PannelloStato
 
     ''' <summary>
     ''' Shows one status report. The whole update sits in a Try, so a report that cannot be read,
-    ''' or a device that is gone (Butler.HwVersion then throws), does not stop the USB thread; the
-    ''' values shown before the failing one are kept.
+    ''' or a device that is gone (Butler.HwVersion then throws), raises no error; the values shown
+    ''' before the failing one are kept.
     ''' </summary>
     ''' <param name="settings">Form1's settings built from the panels; they never hold the purchase
     ''' date (page 8), which is taken from the report.</param>
