@@ -18,15 +18,13 @@ Public Class PannelloAmministratori
             Return TextBoxPassword.Text
         End Get
         Set(value As String)
-            If TopLevelControl?.InvokeRequired Then TopLevelControl.Invoke(Sub() Password = value) : Return
             TextBoxPassword.Text = value
         End Set
     End Property
 
     ''' <summary>
     ''' Get: one entry per non-empty box, in box order, with an empty Nome. Set: fills the boxes in
-    ''' order with the first six numbers and clears the others. Set from another thread, the
-    ''' setters run on the UI thread.
+    ''' order with the first six numbers and clears the others.
     ''' </summary>
     Public Property UtentiAmministratori As ButlerLibrary.ClassButlerSettings.Users
         Get
@@ -37,7 +35,6 @@ Public Class PannelloAmministratori
             Return utenti
         End Get
         Set(value As ButlerLibrary.ClassButlerSettings.Users)
-            If TopLevelControl?.InvokeRequired Then TopLevelControl.Invoke(Sub() UtentiAmministratori = value) : Return
             Dim t = Caselle
             For i = 0 To t.Length - 1
                 If value IsNot Nothing AndAlso i < value.Count Then

@@ -68,7 +68,6 @@ Public Class PannelloRing
             Return CInt(NumericPulseDelay.Value)
         End Get
         Set(value As Integer)
-            If TopLevelControl?.InvokeRequired Then TopLevelControl.Invoke(Sub() _PULSE_DELAY = value) : Return
             NumericPulseDelay.Value = Math.Max(NumericPulseDelay.Minimum, Math.Min(NumericPulseDelay.Maximum, value))
         End Set
     End Property
@@ -87,7 +86,6 @@ Public Class PannelloRing
             Return 0
         End Get
         Set(value As Integer)
-            If TopLevelControl?.InvokeRequired Then TopLevelControl.Invoke(Sub() _RMODE = value) : Return
             Select Case value
                 Case 1
                     RadioButton2.Checked = True
@@ -109,7 +107,6 @@ Public Class PannelloRing
             Return If(CheckBoxFeedback.Checked, 1, 0)
         End Get
         Set(value As Integer)
-            If TopLevelControl?.InvokeRequired Then TopLevelControl.Invoke(Sub() _SMS_FEEDBACK = value) : Return
             CheckBoxFeedback.Checked = (value = 1)
         End Set
     End Property
@@ -119,7 +116,6 @@ Public Class PannelloRing
             Return SmsTextboxPulse.Text
         End Get
         Set(value As String)
-            If TopLevelControl?.InvokeRequired Then TopLevelControl.Invoke(Sub() _SMS_PULSE_TEXT = value) : Return
             SmsTextboxPulse.Text = value
         End Set
     End Property

@@ -53,10 +53,8 @@ Public Class PannelloStato
     ''' Adds a line at the bottom of the debug list and scrolls to it.
     ''' </summary>
     Public Sub AddLinedebug(ByVal text As String)
-        InvokeControl(ListBoxDebug, Sub(x)
-                                        x.Items.Add(text)
-                                        x.TopIndex = x.Items.Count - 1
-                                    End Sub)
+        ListBoxDebug.Items.Add(text)
+        ListBoxDebug.TopIndex = ListBoxDebug.Items.Count - 1
     End Sub
 
     ''' <summary>
@@ -64,9 +62,9 @@ Public Class PannelloStato
     ''' </summary>
     Public Sub ClearStatus()
         For Each c As Control In TableLayoutPanel1.Controls
-            If TableLayoutPanel1.GetColumn(c) = 1 Then InvokeControl(c, Sub(x) x.Text = "")
+            If TableLayoutPanel1.GetColumn(c) = 1 Then c.Text = ""
         Next
-        InvokeControl(ListBoxDebug, Sub(x) x.Items.Clear())
+        ListBoxDebug.Items.Clear()
     End Sub
 
     ''' <summary>
@@ -75,7 +73,7 @@ Public Class PannelloStato
     Private Sub SetValue(ByVal label As Label, ByVal value As String)
         If value Is Nothing Then value = ""
         value = value.Replace(vbNullChar, "").Trim()
-        InvokeControl(label, Sub(x) x.Text = value)
+        label.Text = value
     End Sub
 
     Private Function YesNo(ByVal value As Boolean) As String
@@ -85,15 +83,4 @@ Public Class PannelloStato
     Private Function OnOff(ByVal value As Integer) As String
         Return If(value <> 0, "On", "Off")
     End Function
-
-    ' Under Mono, a control whose window was never created (a tab not yet shown) neither needs
-    ' nor does an Invoke, so its form is asked and invoked instead.
-    Private Sub InvokeControl(Of T As Control)(ByVal Control As T, ByVal Action As Action(Of T))
-        Dim owner As Control = If(Control.TopLevelControl, Control)
-        If owner.InvokeRequired Then
-            owner.Invoke(New Action(Of T, Action(Of T))(AddressOf InvokeControl), Control, Action)
-        Else
-            Action.Invoke(Control)
-        End If
-    End Sub
 End Class
