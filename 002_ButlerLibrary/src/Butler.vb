@@ -186,8 +186,8 @@ Public Class Butler
             PageReadedAddress = ByteConversion.BytesToWord(e(61), e(62)) / 64
             PageReaded = New ClassEeprom.Page(ReportToBytes64(e))
         End If
-        If e(1) = 1 Then
-            ' È UNA SCRITTURA ... ACK
+        If e(1) = 1 And Not (e(63) = 172 And e(64) = 173) Then
+            ' È UNA SCRITTURA ... ACK (status report 2 carries the SMS counter's high byte here)
             PageWritedAddress = ByteConversion.BytesToWord(e(2), e(3)) / 64
         End If
         If e(63) = 170 And e(64) = 171 Then
