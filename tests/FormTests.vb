@@ -116,6 +116,7 @@ Public Class FormTests
 
             Assert.True(UiThread.WaitUntil(Function() form.ImageButton9_Scrivi.BackColor = Drawing.Color.DarkOrange))
             Call_(form, "ImageButton9_Scrivi_Click", form, EventArgs.Empty)
+            Assert.False(UiThread.Run(Function() form.ImageButton9_Scrivi.Enabled))     ' no second write meanwhile
             Assert.True(UiThread.WaitUntil(Function() unit.Commands().Count(Function(c) c = "FIRST_OK") = 2 AndAlso form.ImageButton9_Scrivi.Enabled))
 
             Dim written As New ClassButlerSettings(unit.Eeprom())

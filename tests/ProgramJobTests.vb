@@ -57,6 +57,19 @@ Public Class ProgramJobTests
             Assert.Equal(hex, File.ReadAllText(unit.FilePath("firmware.hex")))
             Assert.Equal("SMSB12T", File.ReadAllText(unit.FilePath("model")).Trim())
             Assert.True(UiThread.WaitUntil(Function() dialog.Controls.Find("TextBox1", True)(0).Text.Contains("Reset")))
+
+            ' The unit has left boot mode, so the flasher fails now, and the dialog says so.
+            Dim again As New Threading.Thread(Sub() dialog.FirmwareUpdate()) With {.IsBackground = True}
+            Dim errorBox = Function() Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Text = "Error Program")
+            Try
+                Environment.CurrentDirectory = work
+                again.Start()
+                Assert.True(SimulatedUnit.WaitUntil(Function() errorBox() IsNot Nothing))
+            Finally
+                Environment.CurrentDirectory = keep
+            End Try
+            errorBox().Invoke(Sub() errorBox().Close())
+            Assert.True(again.Join(5000))
             UiThread.Run(Sub() dialog.Dispose())
         End Using
     End Sub

@@ -264,6 +264,8 @@ Public Class Form1
     End Sub
 
     Private Sub ToolStripMenuItem3_ESCI_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem3_ESCI.Click
+        ' End skips the save that closing the main form does, so the stored language is saved here.
+        My.Settings.Save()
         End
     End Sub
 
@@ -624,11 +626,14 @@ Public Class Form1
 
     Private Sub ScriviButler()
         ' After a successful write, the settings are read back, so the panels and curr reflect the
-        ' device.
-        If Butler.WriteSettings(ImpostazioniScrittura()) Then
+        ' device. The settings are built from the panels on the window's thread.
+        If Butler.WriteSettings(Me.Invoke(New Func(Of ButlerLibrary.ClassButlerSettings)(AddressOf ImpostazioniScrittura))) Then
             InvokeControl(Of ProgressBar)(ProgressBar1, Sub(x) x.Value = 0)
             InvokeControl(Of Form1)(Me, Sub(xx) xx.DISABILITA_UI())
             LeggiButler()
+        Else
+            ' A failed write gives back the UI that the Write click disabled.
+            InvokeControl(Of Form1)(Me, Sub(xx) xx.ABILITA_UI())
         End If
 
 
@@ -640,8 +645,8 @@ Public Class Form1
     ''' <summary>
     ''' This builds a new settings object from the panels. It also changes the UI: it clears the
     ''' alarm enables when _TMODE is 0, copies modes between panels, and enables ImageButton4 only
-    ''' while a sensor is selected. The timer calls it about every 600 ms, and ScriviButler calls it
-    ''' on a worker thread, so those UI side effects repeat.
+    ''' while a sensor is selected. The timer calls it about every 600 ms, and ScriviButler has it run
+    ''' on the window's thread, so those UI side effects repeat.
     ''' </summary>
     Private Function ImpostazioniScrittura() As ButlerLibrary.ClassButlerSettings
         Dim settings As New ButlerLibrary.ClassButlerSettings(Nothing)
@@ -663,9 +668,8 @@ Public Class Form1
             settings.NTC1Calibration = ._TARATURA_SENSORE_INTERNO
             settings.NotifyFrostSms = ._TESTO_SMS_NOTIFICA
             settings.ModeTemperature = ._TMODE
-            ' Control writes in this function go through InvokeControl because it can run on the
-            ' write worker thread. ImageButton4 opens the alarm thresholds tab and is enabled only
-            ' while _TMODE is not 0, as an alarm needs a sensor.
+            ' ImageButton4 opens the alarm thresholds tab and is enabled only while _TMODE is not 0,
+            ' as an alarm needs a sensor.
             InvokeControl(Of ImageButton)(ImageButton4, Sub(x) x.Enabled = (._TMODE <> 0))
         End With
 
@@ -920,6 +924,7 @@ Public Class Form1
 
     Private Sub ImageButton9_Scrivi_Click(sender As Object, e As EventArgs) Handles ImageButton9_Scrivi.Click
 
+        DISABILITA_UI()
         ProgressBar1.Maximum = Butler.LoadSaveMaximumProgressValue
         Dim workerThread As New Thread(AddressOf ScriviButler)
         workerThread.Priority = ThreadPriority.Lowest

@@ -67,11 +67,12 @@ Public Class PannelloCredito
         Me.RadioButton3.Text = value.GetString("String405")
         Me.RadioButton4.Text = value.GetString("String406")
         Me.labelcredit.Text = value.GetString("String407")
-        ' Only the mode handlers copy strnumero or strcomando into Labelnumber, so a new caption
-        ' shows there after the next mode change.
+        ' The mode handlers copy strnumero or strcomando into Labelnumber; the caption of the mode
+        ' shown is set here too.
         strnumero = value.GetString("String408")
         Me.labeltext.Text = value.GetString("String409")
         strcomando = value.GetString("String410")
+        Me.Labelnumber.Text = If(RadioButton2.Checked, strcomando, strnumero)
     End Sub
 
     ''' <summary>

@@ -44,19 +44,16 @@ Public Class PannelloRing
     End Property
 
     ''' <summary>
-    ''' Replaces the grid contents with the list, at most 300 rows. Called from another thread, it
-    ''' fills the grid on the UI thread.
+    ''' Replaces the grid contents with the list, at most 300 rows.
     ''' </summary>
     Public Sub _SET_UTENTI_RING(ByVal users As ButlerLibrary.ClassButlerSettings.Users)
-        InvokeControl(DataGridView1, Sub(x)
-                                         x.Rows.Clear()
-                                         If users IsNot Nothing Then
-                                             For i = 0 To Math.Min(users.Count, MaxNumeri) - 1
-                                                 x.Rows.Add(users(i).Numero, users(i).Nome)
-                                             Next
-                                         End If
-                                         AggiornaConteggio()
-                                     End Sub)
+        DataGridView1.Rows.Clear()
+        If users IsNot Nothing Then
+            For i = 0 To Math.Min(users.Count, MaxNumeri) - 1
+                DataGridView1.Rows.Add(users(i).Numero, users(i).Nome)
+            Next
+        End If
+        AggiornaConteggio()
     End Sub
 
     ''' <summary>
@@ -156,13 +153,11 @@ Public Class PannelloRing
     End Property
 
     ''' <summary>
-    ''' The warning shows when the thermostat is on and a ring mode (1 or 2) takes the relay.
-    ''' Form1 sets _TMODE and _RMODE from worker threads too, hence InvokeControl; only the text
-    ''' changes, since showing a control off the UI thread would create its window there.
+    ''' The warning shows when the thermostat is on and a ring mode (1 or 2) takes the relay; only
+    ''' its text changes.
     ''' </summary>
     Private Sub AggiornaAvviso()
-        Dim testo As String = If(tmode > 0 AndAlso (_RMODE = 1 OrElse _RMODE = 2), strAvviso, "")
-        InvokeControl(LabelWarning, Sub(x) x.Text = testo)
+        LabelWarning.Text = If(tmode > 0 AndAlso (_RMODE = 1 OrElse _RMODE = 2), strAvviso, "")
     End Sub
 
     Private Sub AggiornaConteggio()
@@ -208,14 +203,4 @@ Public Class PannelloRing
         AggiornaConteggio()
     End Sub
 
-    ' Under Mono, a control whose window was never created (a tab not yet shown) neither needs
-    ' nor does an Invoke, so its form is asked and invoked instead.
-    Private Sub InvokeControl(Of T As Control)(ByVal Control As T, ByVal Action As Action(Of T))
-        Dim owner As Control = If(Control.TopLevelControl, Control)
-        If owner.InvokeRequired Then
-            owner.Invoke(New Action(Of T, Action(Of T))(AddressOf InvokeControl), Control, Action)
-        Else
-            Action.Invoke(Control)
-        End If
-    End Sub
 End Class

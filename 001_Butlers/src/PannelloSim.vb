@@ -30,9 +30,7 @@ Public Class PannelloSim
 
             Do Until parser.EndOfData
                 Try
-                    ' A malformed line is skipped. A line with fewer than two fields raises a
-                    ' different exception, which ends loading at that row and also skips the sort
-                    ' and the country preselection.
+                    ' A malformed line, or a line with fewer than two fields, is skipped.
                     currentrow = parser.ReadFields
 
                     'Se la combobox non contiene un elemento lo aggiungo
@@ -48,9 +46,11 @@ Public Class PannelloSim
 
                 Catch ex1 As MalformedLineException
 
+                Catch ex2 As IndexOutOfRangeException
 
                 End Try
             Loop
+            parser.Close()
 
             DataGridView1.Sort(GSMOperator, System.ComponentModel.ListSortDirection.Ascending)
 
@@ -180,6 +180,8 @@ Public Class PannelloSim
 
                 End If
             Next
+
+            DataGridView1.ResumeLayout()
 
             ' Returns True even when no row matched; False only when an exception was thrown.
             Return True

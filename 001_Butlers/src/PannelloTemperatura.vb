@@ -67,9 +67,9 @@ Public Class PannelloTemperatura
     ''' </summary>
     Private Sub GraficRefresh1()
         Dim UpdateIcon As System.Drawing.Image = My.Resources.refresh16
-        Me.LabelG_sens_int.Image = UpdateIcon
+        InvokeControl(Me.LabelG_sens_int, Sub(x) x.Image = UpdateIcon)
         Thread.Sleep(250)
-        Me.LabelG_sens_int.Image = Nothing
+        InvokeControl(Me.LabelG_sens_int, Sub(x) x.Image = Nothing)
     End Sub
     ''' <summary>
     ''' Shows the refresh icon on the external reading for 250 ms, then removes any image on the
@@ -77,9 +77,9 @@ Public Class PannelloTemperatura
     ''' </summary>
     Private Sub GraficRefresh2()
         Dim UpdateIcon As System.Drawing.Image = My.Resources.refresh16
-        Me.LabelH_sens_ext.Image = UpdateIcon
+        InvokeControl(Me.LabelH_sens_ext, Sub(x) x.Image = UpdateIcon)
         Thread.Sleep(250)
-        Me.LabelH_sens_ext.Image = Nothing
+        InvokeControl(Me.LabelH_sens_ext, Sub(x) x.Image = Nothing)
     End Sub
 
     Public Sub ResetPannello()
@@ -459,7 +459,7 @@ Public Class PannelloTemperatura
             With Me.NumericHyst1
                 If value >= .Minimum AndAlso value <= .Maximum Then
                     .Value = value
-                Else : .Value = 5
+                Else : .Value = 0.5
                 End If
             End With
         End Set
@@ -485,7 +485,7 @@ Public Class PannelloTemperatura
             With Me.NumericHyst2
                 If value >= .Minimum AndAlso value <= .Maximum Then
                     .Value = value
-                Else : .Value = 10
+                Else : .Value = 1
                 End If
             End With
         End Set

@@ -21,6 +21,7 @@ Public Class Bootloader
             My.Computer.FileSystem.WriteAllBytes(tmpfw, System.Text.Encoding.ASCII.GetBytes(decryptedfile), False)
 
             ' if Windows UAC will request to elevate rights, we will get an exception with this 
+            If UpdateProcess IsNot Nothing Then UpdateProcess.Dispose()
             UpdateProcess = New Process
             UpdateProcess.StartInfo.UseShellExecute = False
             UpdateProcess.StartInfo.CreateNoWindow = True
@@ -32,11 +33,14 @@ Public Class Bootloader
             UpdateProcess.Start()
             UpdateProcess.BeginOutputReadLine()
             UpdateProcess.WaitForExit()
+            ' A flasher that ends with an error code has not programmed the unit.
+            If UpdateProcess.ExitCode <> 0 Then Throw New Exception("Programming failed, flasher exit code " & UpdateProcess.ExitCode)
             ' close the progress informer
             InvokeControl(ProgressBar1, Sub(p) p.Value = p.Maximum)
             Thread.Sleep(1000)
             InvokeControl(ProgressBar1, Sub(p) p.Value = 0)
         Catch exp As Exception
+            InvokeControl(Me, Sub(x) MsgBox(exp.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Error Program"))
         End Try
 
     End Sub
@@ -157,7 +161,9 @@ Public Class Bootloader
         If e IsNot Nothing AndAlso e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
         Application.Exit()
 
-        Process.Start(Application.ExecutablePath)
+        ' Only the unit leaving boot mode (HidDevice_Removed, without event args) starts the
+        ' program again; a user closing the dialog quits it.
+        If e Is Nothing Then Process.Start(Application.ExecutablePath)
     End Sub
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -191,6 +197,9 @@ Public Class Bootloader
 
     Private Async Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
         ' note the Async keyword, used in advanced multithreading
+        ' Program stays disabled while the update runs, so a second click starts no second one.
+        Button2.Enabled = False
         Await TaskEx.Run(AddressOf FirmwareUpdate)
+        Button2.Enabled = True
     End Sub
 End Class

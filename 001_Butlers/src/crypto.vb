@@ -5,9 +5,10 @@ Public Class Crypto
     ' geniero la chiave che utilizzo per la «crittografia» in una funzione a parte
     Public Shared Function Method(ByVal key As String) As TripleDES
 
-        Dim md5Hasher As New MD5CryptoServiceProvider()
-        Method = New TripleDESCryptoServiceProvider()
-        Method.Key = md5Hasher.ComputeHash(Encoding.Unicode.GetBytes(key))
+        Using md5Hasher As New MD5CryptoServiceProvider()
+            Method = New TripleDESCryptoServiceProvider()
+            Method.Key = md5Hasher.ComputeHash(Encoding.Unicode.GetBytes(key))
+        End Using
         Method.IV = New Byte(CInt(Method.BlockSize / 8 - 1)) {}
 
     End Function
@@ -15,10 +16,10 @@ Public Class Crypto
     Public Shared Function Encrypt(ByRef value As String, ByVal key As String) As Byte()
 
         ' attingo tramite method alla chiave 
-        Dim des As TripleDES = Method(key)
-        Dim desencrypt As ICryptoTransform = des.CreateEncryptor
-        Dim buffer() As Byte = Encoding.Unicode.GetBytes(value)
-        Return desencrypt.TransformFinalBlock(buffer, 0, buffer.Length)
+        Using des As TripleDES = Method(key), desencrypt As ICryptoTransform = des.CreateEncryptor
+            Dim buffer() As Byte = Encoding.Unicode.GetBytes(value)
+            Return desencrypt.TransformFinalBlock(buffer, 0, buffer.Length)
+        End Using
 
     End Function
     ' funzione che decrittografa
@@ -27,11 +28,11 @@ Public Class Crypto
         Dim buffer() As Byte = Convert.FromBase64String(value)
 
         ' attingo tramite method alla chiave 
-        Dim des As TripleDES = Method(key)
-        Dim desdencrypt As ICryptoTransform = des.CreateDecryptor
-        Dim decryptbyte() As Byte = desdencrypt.TransformFinalBlock(buffer, 0, buffer.Length)
+        Using des As TripleDES = Method(key), desdencrypt As ICryptoTransform = des.CreateDecryptor
+            Dim decryptbyte() As Byte = desdencrypt.TransformFinalBlock(buffer, 0, buffer.Length)
 
-        Return UnicodeEncoding.Unicode.GetString(decryptbyte)
+            Return UnicodeEncoding.Unicode.GetString(decryptbyte)
+        End Using
 
     End Function
 
