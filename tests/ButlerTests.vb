@@ -96,8 +96,36 @@ Public Class ButlerTests
             Assert.Equal({"+39345000001", "+39345000002", "+39345000003", "+39345000004"}, written.RingUsers.Select(Function(u) u.Numero).ToArray())
             Assert.True(SimulatedUnit.WaitUntil(Function() unit.Commands().Last() = "APPLY"))
             Assert.True(saved)
+
+            ' A unit that acknowledges no page makes the write fail instead of waiting for ever.
+            GetType(Butler).GetProperty("IHidDevice", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(b, New SilentDevice)
+            Dim unanswered = Threading.Tasks.Task.Run(Function() b.WriteSettings(settings))
+            Assert.True(unanswered.Wait(15000))
+            Assert.False(unanswered.Result)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' A unit that takes every report and answers none.
+    ''' </summary>
+    Private Class SilentDevice
+        Implements HidLibrary.IHidDevice
+        Public Event DataReceived As HidLibrary.DataReceivedEventHandler Implements HidLibrary.IHidDevice.DataReceived
+        Public ReadOnly Property VendorID As Integer Implements HidLibrary.IHidDevice.VendorID
+        Public ReadOnly Property ProductID As Integer Implements HidLibrary.IHidDevice.ProductID
+        Public ReadOnly Property Version As Integer Implements HidLibrary.IHidDevice.Version
+        Public ReadOnly Property ProductName As String Implements HidLibrary.IHidDevice.ProductName
+
+        Public Sub StartInPipeThread() Implements HidLibrary.IHidDevice.StartInPipeThread
+        End Sub
+
+        Public Function GetEmptyReport(ByVal type As HidLibrary.HidReportType) As HidLibrary.HidReport Implements HidLibrary.IHidDevice.GetEmptyReport
+            Return New HidLibrary.HidReport(65)
+        End Function
+
+        Public Sub WriteOutPipeReport(ByVal report As HidLibrary.HidReport) Implements HidLibrary.IHidDevice.WriteOutPipeReport
+        End Sub
+    End Class
 
     <Fact>
     Public Sub StatusReportsReachStatusChanged()

@@ -79,6 +79,12 @@ Public Class LibraryRulesTests
         Dim back = s.RingUsers
         Assert.Equal({"+391", "+393", "+394"}, back.Select(Function(u) u.Numero).ToArray())
         Assert.Equal({"one", "three", "four"}, back.Select(Function(u) u.Nome).ToArray())
+
+        ' A shorter list clears the users taken off it.
+        Dim one As New ClassButlerSettings.Users
+        one.Add("+391", "one")
+        s.RingUsers = one
+        Assert.Equal({"+391"}, s.RingUsers.Select(Function(u) u.Numero).ToArray())
     End Sub
 
     <Fact>
@@ -100,6 +106,10 @@ Public Class LibraryRulesTests
         Dim copy = e(3)
         copy.BYTE_00 = 9
         Assert.Equal(Asc("A"), e.ReadPage(3).BYTE_00)
+        Dim assign As New Threading.Thread(Sub() e(3) = copy) With {.IsBackground = True}
+        assign.Start()
+        Assert.True(assign.Join(5000))
+        Assert.Equal(9, e.ReadPage(3).BYTE_00)
 
         Dim shortPage As New ClassEeprom.Page({1, 2})
         Assert.Equal(64, shortPage.TOARRAY.Length)

@@ -183,8 +183,9 @@ Public Class Butler
         If e Is Nothing Or e.Length <> 65 Then Exit Sub
         If e(63) = 12 And e(64) = 13 Then
             ' È UNA LETTURA
-            PageReadedAddress = ByteConversion.BytesToWord(e(61), e(62)) / 64
+            ' The page is kept before its address is published, as ReadEEprom takes it on the address.
             PageReaded = New ClassEeprom.Page(ReportToBytes64(e))
+            PageReadedAddress = ByteConversion.BytesToWord(e(61), e(62)) / 64
         End If
         If e(1) = 1 And Not (e(63) = 172 And e(64) = 173) Then
             ' È UNA SCRITTURA ... ACK (status report 2 carries the SMS counter's high byte here)
@@ -270,11 +271,17 @@ Public Class Butler
                 Dim r As HidLibrary.HidReport = IHidDevice.GetEmptyReport(HidLibrary.HidReportType.Output)
                 r.Bytes = bReport
 
+                ' A page whose acknowledgement does not come within about 100 ms is sent again; after
+                ' 10 tries the write fails.
                 Dim safecounter As Integer = 0
-                If safecounter = 10 Then Throw New Exception("troppi tentativi")
-                IHidDevice.WriteOutPipeReport(r)
                 Do While PageWritedAddress <> page
-                    Threading.Thread.Sleep(1)
+                    If safecounter = 10 Then Throw New Exception("troppi tentativi")
+                    IHidDevice.WriteOutPipeReport(r)
+                    safecounter += 1
+                    For waited As Integer = 1 To 100
+                        If PageWritedAddress = page Then Exit For
+                        Threading.Thread.Sleep(1)
+                    Next
                 Loop
 
             Next

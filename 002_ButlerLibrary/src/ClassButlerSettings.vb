@@ -721,9 +721,13 @@ Public Class ClassButlerSettings
                     TmpListSMS.Add(TmpStringSMS)
                     TmpList.Add(TmpString)
                 Next
-                ' Only as many pages as the groups need are written, and later pages keep whatever
-                ' they held. Numbers are written before texts, so a failure part way leaves some
+                ' The pages after the last group are written empty, so users taken off the list are
+                ' cleared. Numbers are written before texts, so a failure part way leaves some
                 ' pages updated.
+                Do While TmpList.Count < 100
+                    TmpList.Add(New String(Chr(0), 64))
+                    TmpListSMS.Add(New String(Chr(0), 64))
+                Loop
                 Dim IniIndex As Integer = &H64 'Inizio dell'indirizzo dei numeri telefonici autorizzati alle chiamate delle uscite
                 For Each s In TmpList
                     Me.myEEPROM.WritePage(IniIndex, s)

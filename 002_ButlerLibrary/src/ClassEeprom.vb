@@ -666,7 +666,6 @@ Public Class ClassEeprom
             Return ReadPage(index)
         End Get
         Set(value As Page)
-            MsgBox(value.BYTE_04)
             WritePage(index, value)
         End Set
     End Property
