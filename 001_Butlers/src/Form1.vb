@@ -632,8 +632,9 @@ Public Class Form1
             InvokeControl(Of Form1)(Me, Sub(xx) xx.DISABILITA_UI())
             LeggiButler()
         Else
-            ' A failed write gives back the UI that the Write click disabled.
-            InvokeControl(Of Form1)(Me, Sub(xx) xx.ABILITA_UI())
+            ' A failed write gives back the UI that the Write click disabled, unless the unit left
+            ' meanwhile (Detached hides the main panel).
+            InvokeControl(Of Form1)(Me, Sub(xx) If xx.PanelPrincipale.Visible Then xx.ABILITA_UI())
         End If
 
 
