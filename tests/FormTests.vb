@@ -201,8 +201,10 @@ Public Class FormTests
         Using unit As New SimulatedUnit()
             Dim form = Open()
             Dim de As New Resources.ResourceManager("Butlers.de", GetType(Form1).Assembly)
+            UiThread.Run(Sub() form.PannelloTemperatura1._TMODE = 1)
             Call_(form, "DeToolStripMenuItem_Click", form, EventArgs.Empty)
             UiThread.Run(Sub()
+                             Assert.Equal(1, form.PannelloTemperatura1._TMODE)     ' the thermostat shown stays
                              Assert.Equal(de.GetString("String001"), form.ToolStripMenuItem1_FILE.Text)
                              Assert.Equal(de.GetString("String601"), form.PannelloRing1.LabelMain.Text)
                              Assert.True(form.ToolStripMenuItemDe.Checked)

@@ -357,6 +357,7 @@ Public Class PannelloTemperatura
         End Set
     End Property
 
+    Private modelloImpostato As Integer = -1
     ''' <summary>
     ''' set modello pannello termostato
     ''' </summary>
@@ -364,6 +365,10 @@ Public Class PannelloTemperatura
     ''' <remarks>interviene e gestisce se mostrare solo sensore esterno, solo interno, o tutte e 2 </remarks>
     Public WriteOnly Property _MODELLO As Integer
         Set(ByVal value As Integer)
+            ' Form1 sets the model again on every language change; only a new model clears the
+            ' panel, so the values shown are kept.
+            If value = modelloImpostato Then Exit Property
+            modelloImpostato = value
             Select Case value
                 Case 0 ' mostra anche sensore Esterno
                     ' ResetPannello runs first so each model starts from a cleared panel before
