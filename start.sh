@@ -4,8 +4,8 @@
 # program (/it /en /fr /de, -admin, -debug).
 set -e
 root=$(cd "$(dirname "$0")" && pwd)
-bin="$root/001_Butlers/src/bin/Debug/net48"
-[ -f "$bin/Butlers.exe" ] || dotnet build "$root/001_Butlers/src/Butlers.vbproj"
+bin="$root/Butlers/bin/Debug/net48"
+[ -f "$bin/Butlers.exe" ] || dotnet build "$root/Butlers/Butlers.vbproj"
 export MONO_IOMAP=all
 export BUTLERS_START_SCRIPT="$root/start.sh"   # for the "Butlers Admin" desktop launcher
 export BUTLER_DEVICE_DIR=${BUTLER_DEVICE_DIR:-$HOME/butler-unit}
