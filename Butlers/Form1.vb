@@ -22,7 +22,7 @@ Public Class Form1
                     ToolStripMenuItemFr.Checked = False
                     ToolStripMenuItemEn.Checked = False
                     ToolStripMenuItemIt.Checked = True
-                    ' Form2_Load reads this value on the next start.
+                    ' Form1_Load reads this value on the next start.
                     My.Settings.Localized = "/it"
                 Case "Butlers.en"
                     ToolStripMenuItemDe.Checked = False
@@ -101,7 +101,7 @@ Public Class Form1
             labelfactory.Text = value.GetString("String044")
             labelreset.Text = value.GetString("String045")
             ' Replaces the English default used by the save confirmation box.
-            string1 = value.GetString("String051")
+            savedMessage = value.GetString("String051")
 
             ' These messages are shown for LedCode 1 to 6 in Butler_StuatusChanged.
             error1 = value.GetString("String801")
@@ -164,7 +164,7 @@ Public Class Form1
         My.Settings.Save()
     End Sub
 
-    Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "EVDENIA " + My.Application.Info.ProductName
         ' The command line is handled before the language is chosen, so a /it, /en, /fr or /de
         ' argument overrides the stored choice.
@@ -577,7 +577,7 @@ Public Class Form1
     Private Sub Butler_SettingsSaved(ByVal sender As Object, ByRef e As System.EventArgs) Handles Butler.SettingsSaved
         ABILITA_UI()
     End Sub
-    Dim string1 As String = "Configuration saved!"
+    Dim savedMessage As String = "Configuration saved!"
     Private Sub Butler_StuatusChanged(ByVal sender As Object, ByRef e As ButlerLibrary.ClassButlerStatus) Handles Butler.StuatusChanged
 
         PannelloStato1.Scrivi_Stato(Butler, e, curr)
@@ -866,7 +866,7 @@ Public Class Form1
             ' Saves the current panel values, not the last values read from the device. Style 0 +
             ' 64 is an OK-only box with the information icon.
             If ImpostazioniScrittura.Eeprom.SaveFile(f.FileName) Then
-                MsgBox(string1, 0 + 64)
+                MsgBox(savedMessage, 0 + 64)
             Else
                 MsgBox("Error writing file: ")
             End If

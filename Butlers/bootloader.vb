@@ -166,7 +166,7 @@ Public Class Bootloader
         If e Is Nothing Then Process.Start(Application.ExecutablePath)
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Bootloader_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Button1.Enabled = False
         Me.Button2.Enabled = False
         Me.TextBox1.Enabled = False
