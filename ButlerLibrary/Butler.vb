@@ -13,7 +13,7 @@ Public Class Butler
     Event ProgressChanged(ByVal sender As Object, ByRef e As System.EventArgs)
     Event SettingsLoaded(ByVal sender As Object, ByRef e As ClassButlerSettings)
     Event SettingsSaved(ByVal sender As Object, ByRef e As System.EventArgs)
-    Event StuatusChanged(ByVal sender As Object, ByRef e As ClassButlerStatus)
+    Event StatusChanged(ByVal sender As Object, ByRef e As ClassButlerStatus)
     Event DebugReceived(ByVal sender As Object, ByRef e As DebugReceivedEventArgs)
 
     Enum DeviceModels
@@ -199,7 +199,7 @@ Public Class Butler
         ' yet.
         If e(63) = 172 And e(64) = 173 Then
             Status2temp = ReportToBytes(e)
-            Raise(StuatusChangedEvent, New Object() {Me, New ClassButlerStatus(Status1temp, Status2temp)})
+            Raise(StatusChangedEvent, New Object() {Me, New ClassButlerStatus(Status1temp, Status2temp)})
         End If
         If e(1) = 42 And e(2) = 42 Then
             Dim textmessage As String

@@ -120,7 +120,7 @@ Public Class ClassButlerSettings
             Me.myEEPROM.WritePage(0, oPage)
         End Set
     End Property
-    Public Property AutomaticTreshold() As Byte
+    Public Property AutomaticThreshold() As Byte
         Get
             Return Me.myEEPROM(0).BYTE_0A
         End Get
@@ -549,7 +549,7 @@ Public Class ClassButlerSettings
     ''' A longer text is cut at 120 and Nothing is not accepted. On read, each page is trimmed of
     ''' NULs at both ends on its own before the two halves are joined.
     ''' </summary>
-    Public Property Inpu1SmsOpen() As String
+    Public Property Input1SmsOpen() As String
         Get
             Dim Risultato As String = System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H14).TOARRAY).Trim(Chr(0)) & System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H15).TOARRAY).Trim(Chr(0))
             Return Risultato
@@ -560,7 +560,7 @@ Public Class ClassButlerSettings
             Me.myEEPROM.WritePage(&H15, value.Substring(60, 60))
         End Set
     End Property
-    Public Property Inpu1SmsClose() As String
+    Public Property Input1SmsClose() As String
         Get
             Dim Risultato As String = System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H16).TOARRAY).Trim(Chr(0)) & System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H17).TOARRAY).Trim(Chr(0))
             Return Risultato
@@ -571,7 +571,7 @@ Public Class ClassButlerSettings
             Me.myEEPROM.WritePage(&H17, value.Substring(60, 60))
         End Set
     End Property
-    Public Property Inpu2SmsOpen() As String
+    Public Property Input2SmsOpen() As String
         Get
             Dim Risultato As String = System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H18).TOARRAY).Trim(Chr(0)) & System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H19).TOARRAY).Trim(Chr(0))
             Return Risultato
@@ -582,7 +582,7 @@ Public Class ClassButlerSettings
             Me.myEEPROM.WritePage(&H19, value.Substring(60, 60))
         End Set
     End Property
-    Public Property Inpu2SmsClose() As String
+    Public Property Input2SmsClose() As String
         Get
             Dim Risultato As String = System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H1A).TOARRAY).Trim(Chr(0)) & System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H1B).TOARRAY).Trim(Chr(0))
             Return Risultato

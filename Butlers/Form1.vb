@@ -103,7 +103,7 @@ Public Class Form1
             ' Replaces the English default used by the save confirmation box.
             savedMessage = value.GetString("String051")
 
-            ' These messages are shown for LedCode 1 to 6 in Butler_StuatusChanged.
+            ' These messages are shown for LedCode 1 to 6 in Butler_StatusChanged.
             error1 = value.GetString("String801")
             error2 = value.GetString("String802")
             error3 = value.GetString("String803")
@@ -578,7 +578,7 @@ Public Class Form1
         ABILITA_UI()
     End Sub
     Dim savedMessage As String = "Configuration saved!"
-    Private Sub Butler_StuatusChanged(ByVal sender As Object, ByRef e As ButlerLibrary.ClassButlerStatus) Handles Butler.StuatusChanged
+    Private Sub Butler_StatusChanged(ByVal sender As Object, ByRef e As ButlerLibrary.ClassButlerStatus) Handles Butler.StatusChanged
 
         PannelloStato1.Scrivi_Stato(Butler, e, curr)
         PannelloTemperatura1._VISUALIZZA_TEMPERATURA_INTERNA = e.GetProbe.NTCinternal
@@ -664,7 +664,7 @@ Public Class Form1
             settings.FrostHysteresis = ._ISTERESI_ANTIGELO
             settings.AutomaticHysteresis = ._ISTERESI_AUTOMATICO
             settings.FrostThreshold = ._SOGLIA_ANTIGELO
-            settings.AutomaticTreshold = ._SOGLIA_AUTOMATICO
+            settings.AutomaticThreshold = ._SOGLIA_AUTOMATICO
             settings.NTC2Calibration = ._TARATURA_SENSORE_ESTERNO
             settings.NTC1Calibration = ._TARATURA_SENSORE_INTERNO
             settings.NotifyFrostSms = ._TESTO_SMS_NOTIFICA
@@ -717,11 +717,11 @@ Public Class Form1
             ' The panel delay is stored times 10. For example, 2.0 in the panel becomes 20 in the
             ' settings. VisualizzaImpostazioni divides by 10 to undo this.
             settings.Input1Trigger = ._INPUT1_SMS_DELAY * 10
-            settings.Inpu1SmsClose = ._INPUT1_TEXT_CLOSE
-            settings.Inpu1SmsOpen = ._INPUT1_TEXT_OPEN
+            settings.Input1SmsClose = ._INPUT1_TEXT_CLOSE
+            settings.Input1SmsOpen = ._INPUT1_TEXT_OPEN
             settings.Input2Trigger = ._INPUT2_SMS_DELAY * 10
-            settings.Inpu2SmsClose = ._INPUT2_TEXT_CLOSE
-            settings.Inpu2SmsOpen = ._INPUT2_TEXT_OPEN
+            settings.Input2SmsClose = ._INPUT2_TEXT_CLOSE
+            settings.Input2SmsOpen = ._INPUT2_TEXT_OPEN
 
         End With
 
@@ -762,7 +762,7 @@ Public Class Form1
             ._ISTERESI_ANTIGELO = settings.FrostHysteresis
             ._ISTERESI_AUTOMATICO = settings.AutomaticHysteresis
             ._SOGLIA_ANTIGELO = settings.FrostThreshold
-            ._SOGLIA_AUTOMATICO = settings.AutomaticTreshold
+            ._SOGLIA_AUTOMATICO = settings.AutomaticThreshold
             ._TARATURA_SENSORE_ESTERNO = settings.NTC2Calibration
             ._TARATURA_SENSORE_INTERNO = settings.NTC1Calibration
             ._TESTO_SMS_NOTIFICA = settings.NotifyFrostSms
@@ -797,11 +797,11 @@ Public Class Form1
             ' This is the inverse of the times-10 in ImpostazioniScrittura: 20 in the settings
             ' becomes 2.0 in the panel.
             ._INPUT1_SMS_DELAY = settings.Input1Trigger / 10
-            ._INPUT1_TEXT_CLOSE = settings.Inpu1SmsClose
-            ._INPUT1_TEXT_OPEN = settings.Inpu1SmsOpen
+            ._INPUT1_TEXT_CLOSE = settings.Input1SmsClose
+            ._INPUT1_TEXT_OPEN = settings.Input1SmsOpen
             ._INPUT2_SMS_DELAY = settings.Input2Trigger / 10
-            ._INPUT2_TEXT_CLOSE = settings.Inpu2SmsClose
-            ._INPUT2_TEXT_OPEN = settings.Inpu2SmsOpen
+            ._INPUT2_TEXT_CLOSE = settings.Input2SmsClose
+            ._INPUT2_TEXT_OPEN = settings.Input2SmsOpen
 
             ' This must follow the temperature panel block above, so that the inputs panel copies
             ' the _TMODE just loaded.

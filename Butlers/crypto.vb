@@ -28,8 +28,8 @@ Public Class Crypto
         Dim buffer() As Byte = Convert.FromBase64String(value)
 
         ' attingo tramite CreateCipher alla chiave 
-        Using des As TripleDES = CreateCipher(key), desdencrypt As ICryptoTransform = des.CreateDecryptor
-            Dim decryptbyte() As Byte = desdencrypt.TransformFinalBlock(buffer, 0, buffer.Length)
+        Using des As TripleDES = CreateCipher(key), desdecrypt As ICryptoTransform = des.CreateDecryptor
+            Dim decryptbyte() As Byte = desdecrypt.TransformFinalBlock(buffer, 0, buffer.Length)
 
             Return UnicodeEncoding.Unicode.GetString(decryptbyte)
         End Using

@@ -40,7 +40,7 @@ Public Class ButlerTests
         Dim stored As New ClassButlerSettings
         stored.Password = "4321"
         stored.ModeRelay = 1
-        stored.Inpu1SmsOpen = "door open"
+        stored.Input1SmsOpen = "door open"
         Dim ring As New ClassButlerSettings.Users
         ring.Add("+39333000299", "gate")
         stored.RingUsers = ring
@@ -54,7 +54,7 @@ Public Class ButlerTests
             Assert.True(b.ReadSettings(loaded))
 
             Assert.Equal("4321", loaded.Password)
-            Assert.Equal("door open", loaded.Inpu1SmsOpen)
+            Assert.Equal("door open", loaded.Input1SmsOpen)
             Assert.Equal("+39333000299", loaded.RingUsers.Single().Numero)
             Assert.Equal("gate", raised.RingUsers.Single().Nome)
             Assert.True(SimulatedUnit.WaitUntil(Function() unit.Commands().Contains("FIRST_OK")))
@@ -141,7 +141,7 @@ Public Class ButlerTests
             unit.Plug("SMSB12T")
             Dim b = Attach(unit)
             Dim status As ClassButlerStatus = Nothing
-            AddHandler b.StuatusChanged, Sub(s As Object, ByRef e As ClassButlerStatus) status = e
+            AddHandler b.StatusChanged, Sub(s As Object, ByRef e As ClassButlerStatus) status = e
 
             Assert.True(SimulatedUnit.WaitUntil(Function() status IsNot Nothing))
 

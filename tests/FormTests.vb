@@ -42,8 +42,8 @@ Public Class FormTests
         ring.Add("+39333444", "gate")
         s.RingUsers = ring
         s.ModeTemperature = 1
-        s.AutomaticTreshold = 22
-        s.Inpu1SmsOpen = "door open"
+        s.AutomaticThreshold = 22
+        s.Input1SmsOpen = "door open"
         s.PinCodeEnabled = True
         s.PincodeText = "4321"
         s.CreditMode = 3
@@ -123,13 +123,13 @@ Public Class FormTests
             Assert.Equal("5678", written.Password)
             Assert.Equal("+39000111", written.Administrators.Single().Numero)
             Assert.Equal(1, written.ModeTemperature)
-            Assert.Equal(25, written.AutomaticTreshold)
+            Assert.Equal(25, written.AutomaticThreshold)
             Assert.True(written.TemperatureAlarm1Enabled)
             Assert.Equal(30, written.TemperatureAlarm1Threshold)
             Assert.Equal("too hot", written.TemperatureAlarm1SmsHigh)
             Assert.Equal(3, written.ModeRelay)
             Assert.Equal("relay", written.RingUsers.Single().Nome)
-            Assert.Equal("open", written.Inpu1SmsOpen)
+            Assert.Equal("open", written.Input1SmsOpen)
             Assert.Equal(30, written.Input1Trigger)
             Assert.True(written.PinCodeEnabled)
             Assert.Equal("9999", written.PincodeText)

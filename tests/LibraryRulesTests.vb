@@ -18,7 +18,7 @@ Public Class LibraryRulesTests
         s.CreditMode = 3
         s.CreditNumberPhone = "4916"
         s.CreditSmsBody = "SALDO"
-        s.Inpu2SmsClose = New String("x"c, 70) & "y"
+        s.Input2SmsClose = New String("x"c, 70) & "y"
         s.PulseTextSms = New String("p"c, 65)
 
         Dim page0 = s.Eeprom.ReadPage(0).TOARRAY
@@ -40,7 +40,7 @@ Public Class LibraryRulesTests
         Assert.Equal(Asc("S"), page6(21))
 
         Assert.Equal(New String("x"c, 60), s.Eeprom.ReadPageToString(&H1A).TrimEnd(Chr(0)))
-        Assert.Equal(New String("x"c, 70) & "y", s.Inpu2SmsClose)
+        Assert.Equal(New String("x"c, 70) & "y", s.Input2SmsClose)
         Assert.Equal(New String("p"c, 60), s.PulseTextSms)
     End Sub
 

@@ -8,7 +8,7 @@ Public Class ProgramJobTests
     Public Sub FactorySettingsWriteTheModelsFileToTheUnitThenReset()
         Dim junk As New ClassButlerSettings
         junk.Password = "9999"
-        junk.Inpu1SmsOpen = "no input 1 on this model"
+        junk.Input1SmsOpen = "no input 1 on this model"
         Using unit As New SimulatedUnit("SMSBM21", junk.Eeprom)
             Dim form = FormTests.OpenWithUnit()
             Assert.Equal("", UiThread.Run(Function() form.PannelloIngressi1._INPUT1_TEXT_OPEN))
