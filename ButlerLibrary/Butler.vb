@@ -187,7 +187,7 @@ Public Class Butler
             PageReaded = New ClassEeprom.Page(ReportToBytes64(e))
             PageReadedAddress = ByteConversion.BytesToWord(e(61), e(62)) / 64
         End If
-        If e(1) = 1 And Not (e(63) = 172 And e(64) = 173) Then
+        If e(1) = HidRequests.ACK And Not (e(63) = 172 And e(64) = 173) Then
             ' È UNA SCRITTURA ... ACK (status report 2 carries the SMS counter's high byte here)
             PageWritedAddress = ByteConversion.BytesToWord(e(2), e(3)) / 64
         End If
@@ -256,8 +256,8 @@ Public Class Butler
                 Dim bReport(64) As Byte
 
                 bReport(0) = 0
-                ' Command 5 is WRITE_EEPROM in HidRequests. Byte 64 carries &H12.
-                bReport(1) = 5
+                ' Byte 64 carries &H12.
+                bReport(1) = HidRequests.WRITE_EEPROM
                 bReport(2) = Integer.Parse(sAddress.Substring(0, 2), System.Globalization.NumberStyles.HexNumber)
                 bReport(3) = Integer.Parse(sAddress.Substring(2, 2), System.Globalization.NumberStyles.HexNumber)
                 ' Only 60 data bytes follow the 4-byte header, so bytes 60 to 63 of each page are
@@ -313,8 +313,7 @@ Public Class Butler
                 Dim bReport(64) As Byte
 
                 bReport(0) = 0
-                ' Command 4 is READ_EEPROM in HidRequests.
-                bReport(1) = 4
+                bReport(1) = HidRequests.READ_EEPROM
                 bReport(2) = Integer.Parse(sAddress.Substring(0, 2), System.Globalization.NumberStyles.HexNumber)
                 bReport(3) = Integer.Parse(sAddress.Substring(2, 2), System.Globalization.NumberStyles.HexNumber)
                 bReport(4) = &H11

@@ -10,7 +10,7 @@ Public Module ByteConversion
     ''' 300.
     ''' </summary>
     Public Function BytesToWord(ByVal HByte As Byte, ByVal LByte As Byte) As Integer
-        BytesToWord = CInt((HByte * 256)) + LByte
+        BytesToWord = HByte * 256 + LByte
     End Function
 
     ''' <summary>

@@ -258,7 +258,7 @@ Public Class Form1
             printForm1.PrinterSettings = PD.PrinterSettings
             printForm1.PrinterSettings.DefaultPageSettings.Landscape = True
             printForm1.PrintAction = Drawing.Printing.PrintAction.PrintToPreview
-            printForm1.Print(Me, CType(3, Microsoft.VisualBasic.PowerPacks.Printing.PrintForm.PrintOption))
+            printForm1.Print(Me, Microsoft.VisualBasic.PowerPacks.Printing.PrintForm.PrintOption.FullWindow)
         End If
 
     End Sub
@@ -863,10 +863,9 @@ Public Class Form1
         f.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.Desktop
 
         If f.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' Saves the current panel values, not the last values read from the device. Style 0 +
-            ' 64 is an OK-only box with the information icon.
+            ' Saves the current panel values, not the last values read from the device.
             If ImpostazioniScrittura.Eeprom.SaveFile(f.FileName) Then
-                MsgBox(savedMessage, 0 + 64)
+                MsgBox(savedMessage, MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
             Else
                 MsgBox("Error writing file: ")
             End If

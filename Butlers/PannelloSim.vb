@@ -34,8 +34,8 @@ Public Class PannelloSim
                     currentrow = parser.ReadFields
 
                     'Se la combobox non contiene un elemento lo aggiungo
-                    If Not ComboBoxCountry.Items.Contains(CType(currentrow(1), String)) Then
-                        ComboBoxCountry.Items.Add(CType(currentrow(1), String))
+                    If Not ComboBoxCountry.Items.Contains(currentrow(1)) Then
+                        ComboBoxCountry.Items.Add(currentrow(1))
                     End If
 
                     Dim NewRow As New DataGridViewRow()

@@ -142,7 +142,7 @@ Public Class Bootloader
     ''' <remarks></remarks>
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
         Try
-            Dim dev As HidDevice = (From d As HidDevice In HidDevices.Enumerate(&H4D8, &H3C)).FirstOrDefault
+            Dim dev As HidDevice = (From d As HidDevice In HidDevices.Enumerate(&H4D8, ButlerLibrary.Butler.DeviceModels.PID_Bootloader)).FirstOrDefault
             If dev IsNot Nothing Then
 
                 HidDevice = dev

@@ -9,7 +9,7 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
     Public Class PrintForm
         Inherits Component
 
-        ' What part of the form goes on the page; Form1 passes 3, the whole window.
+        ' What part of the form goes on the page; Form1 passes FullWindow, the whole window.
         Public Enum PrintOption
             FullWindow = 3
         End Enum
