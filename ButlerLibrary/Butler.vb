@@ -144,9 +144,7 @@ Public Class Butler
 
     ReadOnly Property HwVersion As String
         Get
-            Dim ToRet As String
-            ToRet = Format(Hex(IHidDevice.Version) / 100, "0.0")
-            Return ToRet.Replace(",", ".")
+            Return Format(Hex(IHidDevice.Version) / 100, "0.0").Replace(",", ".")
         End Get
     End Property
 

@@ -551,8 +551,7 @@ Public Class ClassButlerSettings
     ''' </summary>
     Public Property Input1SmsOpen() As String
         Get
-            Dim Risultato As String = System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H14).TOARRAY).Trim(Chr(0)) & System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H15).TOARRAY).Trim(Chr(0))
-            Return Risultato
+            Return System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H14).TOARRAY).Trim(Chr(0)) & System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H15).TOARRAY).Trim(Chr(0))
         End Get
         Set(ByVal value As String)
             value = value.PadRight(120, Chr(0))
@@ -562,8 +561,7 @@ Public Class ClassButlerSettings
     End Property
     Public Property Input1SmsClose() As String
         Get
-            Dim Risultato As String = System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H16).TOARRAY).Trim(Chr(0)) & System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H17).TOARRAY).Trim(Chr(0))
-            Return Risultato
+            Return System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H16).TOARRAY).Trim(Chr(0)) & System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H17).TOARRAY).Trim(Chr(0))
         End Get
         Set(ByVal value As String)
             value = value.PadRight(120, Chr(0))
@@ -573,8 +571,7 @@ Public Class ClassButlerSettings
     End Property
     Public Property Input2SmsOpen() As String
         Get
-            Dim Risultato As String = System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H18).TOARRAY).Trim(Chr(0)) & System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H19).TOARRAY).Trim(Chr(0))
-            Return Risultato
+            Return System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H18).TOARRAY).Trim(Chr(0)) & System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H19).TOARRAY).Trim(Chr(0))
         End Get
         Set(ByVal value As String)
             value = value.PadRight(120, Chr(0))
@@ -584,8 +581,7 @@ Public Class ClassButlerSettings
     End Property
     Public Property Input2SmsClose() As String
         Get
-            Dim Risultato As String = System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H1A).TOARRAY).Trim(Chr(0)) & System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H1B).TOARRAY).Trim(Chr(0))
-            Return Risultato
+            Return System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H1A).TOARRAY).Trim(Chr(0)) & System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H1B).TOARRAY).Trim(Chr(0))
         End Get
         Set(ByVal value As String)
             value = value.PadRight(120, Chr(0))
@@ -595,8 +591,7 @@ Public Class ClassButlerSettings
     End Property
     Public Property TemperatureAlarm1SmsHigh() As String
         Get
-            Dim Risultato As String = System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H1C).TOARRAY).Trim(Chr(0)) & System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H1D).TOARRAY).Trim(Chr(0))
-            Return Risultato
+            Return System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H1C).TOARRAY).Trim(Chr(0)) & System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H1D).TOARRAY).Trim(Chr(0))
         End Get
         Set(ByVal value As String)
             value = value.PadRight(120, Chr(0))
@@ -606,8 +601,7 @@ Public Class ClassButlerSettings
     End Property
     Public Property TemperatureAlarm1SmsLow() As String
         Get
-            Dim Risultato As String = System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H1E).TOARRAY).Trim(Chr(0)) & System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H1F).TOARRAY).Trim(Chr(0))
-            Return Risultato
+            Return System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H1E).TOARRAY).Trim(Chr(0)) & System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H1F).TOARRAY).Trim(Chr(0))
         End Get
         Set(ByVal value As String)
             value = value.PadRight(120, Chr(0))
@@ -617,8 +611,7 @@ Public Class ClassButlerSettings
     End Property
     Public Property TemperatureAlarm2SmsHigh() As String
         Get
-            Dim Risultato As String = System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H20).TOARRAY).Trim(Chr(0)) & System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H21).TOARRAY).Trim(Chr(0))
-            Return Risultato
+            Return System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H20).TOARRAY).Trim(Chr(0)) & System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H21).TOARRAY).Trim(Chr(0))
         End Get
         Set(ByVal value As String)
             value = value.PadRight(120, Chr(0))
@@ -628,8 +621,7 @@ Public Class ClassButlerSettings
     End Property
     Public Property TemperatureAlarm2SmsLow() As String
         Get
-            Dim Risultato As String = System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H22).TOARRAY).Trim(Chr(0)) & System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H23).TOARRAY).Trim(Chr(0))
-            Return Risultato
+            Return System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H22).TOARRAY).Trim(Chr(0)) & System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H23).TOARRAY).Trim(Chr(0))
         End Get
         Set(ByVal value As String)
             value = value.PadRight(120, Chr(0))
@@ -642,8 +634,7 @@ Public Class ClassButlerSettings
     ''' </summary>
     Public Property PulseTextSms() As String
         Get
-            Dim Risultato As String = System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H26).TOARRAY).Trim(Chr(0))
-            Return Risultato
+            Return System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H26).TOARRAY).Trim(Chr(0))
         End Get
         Set(ByVal value As String)
             value = value.PadRight(120, Chr(0))
@@ -655,8 +646,7 @@ Public Class ClassButlerSettings
     ''' </summary>
     Public Property NotifyFrostSms() As String
         Get
-            Dim Risultato As String = System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H28).TOARRAY).Trim(Chr(0))
-            Return Risultato
+            Return System.Text.Encoding.ASCII.GetString(Me.myEEPROM(&H28).TOARRAY).Trim(Chr(0))
         End Get
         Set(ByVal value As String)
             value = value.PadRight(120, Chr(0))

@@ -97,7 +97,6 @@ Public Class PannelloSoglie
         LabelHyst1.Text = mana.GetString("String703")
         LabelHyst2.Text = mana.GetString("String703")
         Text3 = mana.GetString("String704")
-        Text3 = mana.GetString("String704")
         ' The " T1 (°C)" suffix is added here and is not part of the resource text.
         LabelThreshold1.Text = mana.GetString("String705") + " T1 (°C)"
         LabelThreshold2.Text = mana.GetString("String705") + " T2 (°C)"

@@ -116,7 +116,6 @@ Public Class PannelloTemperatura
         If CheckBox1_sensoreint.Checked = True Or CheckBox2_sensore_ext.Checked = True Then
             Panel2_termostato.Enabled = True  ' abilita tutti gli oggetti del pannello termostato
             PanelAdvanced3_taratura.Enabled = True
-            PanelAdvanced3_taratura.Enabled = True
             PanelAdvanced7_pilota.Enabled = True
             ' With both sensors selected the radio buttons keep their current choice, so the
             ' sensor shown for control is preserved.
@@ -146,8 +145,6 @@ Public Class PannelloTemperatura
             PanelAdvanced5_sensext.Enabled = False
             Panel2_termostato.Enabled = False ' disabilita tutti gli oggetti del pannello termostato
             PanelAdvanced3_taratura.Enabled = False
-            PanelAdvanced4_sensint.Enabled = False
-            PanelAdvanced5_sensext.Enabled = False
             LabelG_sens_int.Text = ""
             LabelH_sens_ext.Text = ""
             PanelAdvanced7_pilota.Enabled = False
@@ -399,9 +396,7 @@ Public Class PannelloTemperatura
         Get
             ' The control has no decimal places and whole-number steps, so the conversion returns
             ' the value as set.
-            Dim S1 As Integer = Convert.ToInt32(Me.NumericUpDown3_auto.Value)
-
-            Return S1
+            Return Convert.ToInt32(Me.NumericUpDown3_auto.Value)
         End Get
         Set(ByVal value As Integer)
 
@@ -424,9 +419,7 @@ Public Class PannelloTemperatura
     <DefaultValue(8)> _
     Public Property _SOGLIA_ANTIGELO As Integer
         Get
-            Dim S2 As Integer = Convert.ToInt32(Me.NumericUpDown4_antigelo.Value)
-
-            Return S2
+            Return Convert.ToInt32(Me.NumericUpDown4_antigelo.Value)
         End Get
         Set(ByVal value As Integer)
 
@@ -453,9 +446,7 @@ Public Class PannelloTemperatura
         Get
             ' NumericHyst1 holds degrees with one decimal in steps of 0.5 between 0.5 and 10; the
             ' property exposes tenths of a degree, so a control value of 1.5 reads back as 15.
-            Dim S3 As Single = Me.NumericHyst1.Value * 10
-
-            Return S3
+            Return Me.NumericHyst1.Value * 10
         End Get
         Set(ByVal value As Single)
             ' The incoming tenths are turned into degrees before the range check, so the accepted
@@ -480,9 +471,7 @@ Public Class PannelloTemperatura
         Get
             ' Same tenths scaling as the automatic hysteresis; the designer starts this control at
             ' 1, which reads back as 10.
-            Dim S4 As Single = Me.NumericHyst2.Value * 10
-
-            Return S4
+            Return Me.NumericHyst2.Value * 10
         End Get
         Set(ByVal value As Single)
             ' Tenths become degrees before the range check against 0.5 to 10.
@@ -613,9 +602,7 @@ Public Class PannelloTemperatura
         Get
             ' Convert.ToInt32 on a Decimal rounds half to even, so 2.5 reads as 2 and 3.5 as 4;
             ' only whole numbers come back although the property is Single.
-            Dim SI As Int32 = Convert.ToInt32(Me.NumericUpDown1_calib_int.Value)
-
-            Return SI
+            Return Convert.ToInt32(Me.NumericUpDown1_calib_int.Value)
 
         End Get
         Set(ByVal value As Single)
@@ -637,9 +624,7 @@ Public Class PannelloTemperatura
     Public Property _TARATURA_SENSORE_ESTERNO As Single
         Get
             ' The external calibration is returned with any fraction it holds.
-            Dim SE As Single = Me.NumericUpDown2_calib_ext.Value
-
-            Return SE
+            Return Me.NumericUpDown2_calib_ext.Value
 
         End Get
         Set(ByVal value As Single)
