@@ -51,14 +51,14 @@ Public Class PannelloSoglie
             Dim maxT2 As Single = Convert.ToSingle(NumericThreshold2.Value + NumericHyst2.Value)
             Dim minT2 As Single = Convert.ToSingle(NumericThreshold2.Value - NumericHyst2.Value)
 
-            LabelAlarmT1_max.Text = String.Format(Text1, maxT1)
-            LabelAlarmT1_min.Text = String.Format(Text2, minT1)
-            LabelAlarmT2_max.Text = String.Format(Text1, maxT2)
-            LabelAlarmT2_min.Text = String.Format(Text2, minT2)
-            ' Until _Setlanguages sets Text3, it is Nothing and the text starts at "±". With 2 the
+            LabelAlarmT1_max.Text = String.Format(TextAbove, maxT1)
+            LabelAlarmT1_min.Text = String.Format(TextBelow, minT1)
+            LabelAlarmT2_max.Text = String.Format(TextAbove, maxT2)
+            LabelAlarmT2_min.Text = String.Format(TextBelow, minT2)
+            ' Until _Setlanguages sets TextHysteresis, it is Nothing and the text starts at "±". With 2 the
             ' result is "±2°C = +2°C ; -2°C".
-            LabelDesc1.Text = Text3 + "±" & NumericHyst1.Value & "°C" + " = " + "+" & NumericHyst1.Value & "°C" + " ; " & (-1 * NumericHyst1.Value) & "°C"
-            LabelDesc2.Text = Text3 + "±" & NumericHyst2.Value & "°C" + " = " + "+" & NumericHyst2.Value & "°C" + " ; " & (-1 * NumericHyst2.Value) & "°C"
+            LabelDesc1.Text = TextHysteresis + "±" & NumericHyst1.Value & "°C" + " = " + "+" & NumericHyst1.Value & "°C" + " ; " & (-1 * NumericHyst1.Value) & "°C"
+            LabelDesc2.Text = TextHysteresis + "±" & NumericHyst2.Value & "°C" + " = " + "+" & NumericHyst2.Value & "°C" + " ; " & (-1 * NumericHyst2.Value) & "°C"
         Catch ex As Exception
         End Try
 
@@ -90,13 +90,13 @@ Public Class PannelloSoglie
     Public Sub _Setlanguages(ByVal mana As System.Resources.ResourceManager)
         LabelAlarmT1_max.Text = mana.GetString("String701")
         LabelAlarmT2_max.Text = mana.GetString("String701")
-        Text1 = mana.GetString("String701")
+        TextAbove = mana.GetString("String701")
         LabelAlarmT1_min.Text = mana.GetString("String702")
         LabelAlarmT2_min.Text = mana.GetString("String702")
-        Text2 = mana.GetString("String702")
+        TextBelow = mana.GetString("String702")
         LabelHyst1.Text = mana.GetString("String703")
         LabelHyst2.Text = mana.GetString("String703")
-        Text3 = mana.GetString("String704")
+        TextHysteresis = mana.GetString("String704")
         ' The " T1 (°C)" suffix is added here and is not part of the resource text.
         LabelThreshold1.Text = mana.GetString("String705") + " T1 (°C)"
         LabelThreshold2.Text = mana.GetString("String705") + " T2 (°C)"
@@ -108,9 +108,9 @@ Public Class PannelloSoglie
     End Sub
 
 
-    Private Text1 As String = "Send this SMS when temperature exceeds {0}°C."
-    Private Text2 As String = "Send this SMS when temperature drop below {0}°C"
-    Private Text3 As String
+    Private TextAbove As String = "Send this SMS when temperature exceeds {0}°C."
+    Private TextBelow As String = "Send this SMS when temperature drop below {0}°C"
+    Private TextHysteresis As String
     ''' <summary>
     ''' Assigning Text raises TextChanged and so Modified. MaxLength limits only typing, not this
     ''' setter.
